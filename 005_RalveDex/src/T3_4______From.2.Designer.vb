@@ -1,0 +1,4 @@
+Partial Class T3_4出荷スペースFrom
+    Inherits System.Windows.Forms.Form
+
+End Class
