@@ -467,7 +467,7 @@ Partial Class 配送センター規模計算_改5From
         '
         'PictureBox10
         '
-        Me.PictureBox10.Image = 加工データ確認.作業員数計算
+        Me.PictureBox10.Image = My.Resources.Resources.作業員数計算
         Me.PictureBox10.Location = New System.Drawing.Point(0, 9)
         Me.PictureBox10.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
         Me.PictureBox10.Name = "PictureBox10"

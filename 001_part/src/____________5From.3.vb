@@ -1,6 +1,6 @@
 Option Explicit On
 Imports System.Data.OleDb
-Imports Ts = 配送センター規模計算.Tera計算k1
+Imports Ts = RalveDex.T3_UtilitySoft
 Partial Public Class 配送センター規模計算_改5From : Inherits System.Windows.Forms.Form
 
     Private Sub 入荷バースと入荷スペース計算()

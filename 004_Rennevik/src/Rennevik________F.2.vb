@@ -150,27 +150,27 @@ Partial Public Class Rennevik_出荷データ加工F
         ' Every table is checked; none stops early. Any one missing sets the flag to 0.
         Dim テーブル確認 As Integer = 1
 
-        If K1.AccessTable確認("T000_出荷データ") = False Then
+        If K1.Table有無("T000_出荷データ") = False Then
             テーブル確認 = 0
         End If
 
-        If K1.AccessTable確認("T050_全出荷仮集計") = False Then
+        If K1.Table有無("T050_全出荷仮集計") = False Then
             テーブル確認 = 0
         End If
 
-        If K1.AccessTable確認("T050_日別仮集計") = False Then
+        If K1.Table有無("T050_日別仮集計") = False Then
             テーブル確認 = 0
         End If
 
-        If K1.AccessTable確認("T050_日別出荷単位別仮集計") = False Then
+        If K1.Table有無("T050_日別出荷単位別仮集計") = False Then
             テーブル確認 = 0
         End If
 
-        If K1.AccessTable確認("T100_Data") = False Then
+        If K1.Table有無("T100_Data") = False Then
             テーブル確認 = 0
         End If
 
-        If K1.AccessTable確認("T110_区分換算") = False Then
+        If K1.Table有無("T110_区分換算") = False Then
             テーブル確認 = 0
         End If
 

@@ -181,10 +181,10 @@ Partial Public Class Rennevik_出荷データ加工F
         ' All four tables must exist. If any one is missing, only the message is shown and the
         ' grid keeps its old contents.
         Dim OK = 1
-        If AccessTable確認("T000_出荷データ") = False Then OK = 0
-        If AccessTable確認("T180_EIQランク") = False Then OK = 0
-        If AccessTable確認("T110_区分換算") = False Then OK = 0
-        If AccessTable確認("T200") = False Then OK = 0
+        If Table有無("T000_出荷データ") = False Then OK = 0
+        If Table有無("T180_EIQランク") = False Then OK = 0
+        If Table有無("T110_区分換算") = False Then OK = 0
+        If Table有無("T200") = False Then OK = 0
         If OK = 0 Then
             MsgBox("出荷加工データを表示するために必要なテーブルが有りません " &
                    vbCrLf & vbCrLf &

@@ -15,7 +15,7 @@ Partial Public Class Rennevik_出荷データ加工F
             MsgBox("Tera計算.accdbの有無を確認")
             Exit Sub
         End If
-        If Search_Table("T110_区分換算") = False Then
+        If Tableグループ有無("T110_区分換算") = False Then
             ' Chk1 = 1 marks the processing as finished; 全テーブル削除 puts it back to 0.
             Chk1 = 1
             全テーブル削除済Cb.Checked = True

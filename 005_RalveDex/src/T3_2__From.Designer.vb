@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class T3_2入荷From
+Partial Public Class T3_2入荷From
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer

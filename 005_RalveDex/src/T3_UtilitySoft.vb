@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Imports System.Text
-Module T3_UtilitySoft
+Public Module T3_UtilitySoft
     Public DatPath As String
     Public Dat保存Path As String
     Public SoftDataPath As String
@@ -648,11 +648,11 @@ Module T3_UtilitySoft
         End If
         If DiCount = 0 Then
             MsgBox("dataディレクトリが存在しません,[Tera計算Data]を任意のドライブに複写")
-            End
+            Environment.Exit(0)
         End If
         If DiCount >= 2 Then
             MsgBox("dataディレクトリが複数存在します")
-            End
+            Environment.Exit(0)
         End If
         ' Every data location hangs off the one folder found. MyDB stays Nothing until this runs,
         ' and every query helper below builds its connection string from it.
@@ -1260,6 +1260,72 @@ NextCol:
 #Region "出荷量計算 参照"
 
 
+#End Region
+
+#Region "EIQ参考 (002) と Rennevik (004) が使う共通変数"
+    Public ケース出荷保管設備Pac As String
+    Public ケース出荷出荷設備Pac As String
+    Public バラ出荷保管設備Pac As String
+    Public バラ出荷出荷設備Pac As String
+
+    Public 全データ延べ発送先数 As Double
+    Public 全データ延べアイテム数 As Double
+    Public 全データ行数 As Double
+    Public 全データバラ数 As Double
+    Public 全データケース換算 As Double
+    Public 全データPL換算 As Double
+    Public 全データ容積換算 As Double
+    Public 全データ重量換算 As Double
+    Public 全データ発送先数 As Double
+    Public 全データアイテム数 As Double
+
+    '一度だけ実行するためのチェック
+    Public EIQデータ作成Chk As Integer
+    Public Tera計算_EIQ曲線図Chk As Integer
+    Public Tera計算_EIQ散布図Chk As Integer
+    Public Tera計算_EIQ表Chk As Integer
+    Public Tera計算_EiQマトリクスChk As Integer
+    Public 全データ集計Chk As Integer
+    Public 出荷単位別集計Chk As Integer
+    Public 各区分集計chk As Integer
+    Public ABC分析Chk As Integer
+    Public Chk2 As Integer
+    Public Chk3 As Integer
+    Public ChartName As System.Windows.Forms.DataVisualization.Charting.Chart
+
+    Public TpChk1 As Integer
+    Public ケース出荷ランクキー As String
+    Public バラ出荷ランクキー As String
+    Public 全出荷ランクキー As String
+    Public ランク記号 As String
+
+    '出荷データチェック用 (メニューK1 と同じ値)
+    Public 出荷先数C As Double = 1585 - 1067
+    Public アイテム数C As Double = 7395 - 2801
+    Public 行数C As Double = 249540 - 182940
+    Public バラ数C As Double = 386889
+
+    Public Sub Accessのプロセスを強制終了()
+        For Each p In Process.GetProcessesByName("MSACCESS")
+            p.Kill()
+        Next
+    End Sub
+
+    Public Sub Accessを閉じる()
+        For Each p In Process.GetProcessesByName("MSACCESS")
+            p.CloseMainWindow()
+        Next
+    End Sub
+    ''' <summary>
+    ''' タブページを、親のタブコントロールをたどって全て選択し表示する
+    ''' </summary>
+    Public Sub タブ選択(ByVal Tp As TabPage)
+        Dim c As Control = Tp
+        While c IsNot Nothing
+            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+    End Sub
 #End Region
 
 End Module
