@@ -61,7 +61,7 @@ Partial Public Class 配送センター規模計算_改5From
     ''' After the calls, the peak ratio is rounded to one decimal by Int(x*10+0.5)/10, e.g. 1.34
     ''' gives 13.9, then 13, then 1.3.
     ''' </summary>
-    Private Sub 配送センター規模計算_改5From_Load(sender As Object, e As EventArgs)
+    Private Sub 配送センター規模計算_改5From_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Call ファイル確認()
         製作者有効期限L.Text = 会社 & " 有効期限" & 試用版有効期限
