@@ -5,7 +5,7 @@ Namespace ADODB
 
     Public Class Connection
         Public Property ConnectionString As String
-        Friend Conn As Mono.Data.Sqlite.SqliteConnection
+        Friend Conn As Object
 
         Public Sub Open(Optional ByVal ConnectionString As String = Nothing)
             If ConnectionString IsNot Nothing Then Me.ConnectionString = ConnectionString
@@ -18,7 +18,7 @@ Namespace ADODB
         End Function
 
         Public Sub Close()
-            If Conn IsNot Nothing Then Conn.Dispose()
+            Stubs.AccessEngine.閉じる(Conn)
             Conn = Nothing
         End Sub
     End Class
@@ -114,7 +114,7 @@ Namespace ADOX
         End Property
 
         Public Function Create(ByVal ConnectString As String) As Object
-            Stubs.AccessEngine.接続を開く(ConnectString).Dispose()
+            Stubs.AccessEngine.閉じる(Stubs.AccessEngine.接続を開く(ConnectString, True))
             ActiveConnection = ConnectString
             Return Nothing
         End Function

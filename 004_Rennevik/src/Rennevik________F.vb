@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class Rennevik_出荷データ加工F
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ヘルプ設定()
         ファイル確認()
 
