@@ -220,9 +220,9 @@ Partial Public Class Rennevik_出荷データ加工F
             For j = 0 To r - 1
                 .Columns(j).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 For i = 0 To C - 1
-                    ' Column 0 and the first source row are copied unchanged and left out of the
-                    ' column totals. The other cells are multiplied by 1 to force a numeric value.
-                    If i < 1 Or j < 1 Then
+                    ' Column 0 is copied unchanged and left out of the column totals. The other
+                    ' cells are multiplied by 1 to force a numeric value.
+                    If j < 1 Then
                         ' Target rows are offset by one because row 0 holds the copied headers.
                         .Item(j, i + 1).Value = 作業Dgv.Item(j, i).Value
                     Else
