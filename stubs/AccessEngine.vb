@@ -147,6 +147,8 @@ Namespace Stubs
                         Dim v(r.FieldCount - 1) As Object
                         For c As Integer = 0 To r.FieldCount - 1
                             v(c) = r.GetValue(c)
+                            ' 宣言型 REAL の列は Single で返るので、SQLite の持つ倍精度の値を読み直す
+                            If TypeOf v(c) Is Single Then v(c) = r.GetDouble(c)
                         Next
                         行.Add(v)
                     End While
@@ -811,8 +813,14 @@ Namespace Stubs
             番号 = 0
             Dim 行見出し = 書出し(部分(l, 選択 + 1, 取得), 引数名, 番号)
             Dim 括弧 = 集計.FindIndex(Function(t) t.Is記号("("))
+            Dim 閉じ = 括弧, 深さ = 0
+            For 閉じ = 括弧 To 集計.Count - 1
+                If 集計(閉じ).Is記号("(") Then 深さ += 1
+                If 集計(閉じ).Is記号(")") Then 深さ -= 1
+                If 深さ = 0 Then Exit For
+            Next
             Dim 関数 = 書出し(部分(集計, 0, 括弧), 引数名, 番号)
-            Dim 中 = 部分(集計, 括弧 + 1, 集計.Count - 1)
+            Dim 中 = 詰める(部分(集計, 括弧 + 1, 閉じ))
             Dim 列 As New List(Of String)
             For Each v In 値
                 Dim 軸文 = 書出し(軸式, 引数名, 0)
