@@ -90,13 +90,10 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>コードは DDL/DML の実行にも使う。SELECT なら先頭の行の先頭の値を返す</summary>
         Public Function ExecuteScalar() As Object
-            If CommandText.TrimStart().StartsWith("SELECT", StringComparison.OrdinalIgnoreCase) AndAlso CommandText.IndexOf(" INTO ", StringComparison.OrdinalIgnoreCase) < 0 Then
-                Dim dt As New DataTable
-                Global.Stubs.AccessEngine.表に読込(Connection.接続, CommandText, Parameters.値, dt, 処理)
-                If dt.Rows.Count > 0 AndAlso dt.Columns.Count > 0 Then Return dt.Rows(0)(0)
-                Return Nothing
-            End If
-            Global.Stubs.AccessEngine.実行(Connection.接続, CommandText, Parameters.値, 処理)
+            ' SELECT 以外 (SELECT … INTO も) はエンジンが実行だけする
+            Dim dt As New DataTable
+            Global.Stubs.AccessEngine.表に読込(Connection.接続, CommandText, Parameters.値, dt, 処理)
+            If dt.Rows.Count > 0 AndAlso dt.Columns.Count > 0 Then Return dt.Rows(0)(0)
             Return Nothing
         End Function
 
