@@ -549,8 +549,81 @@ Namespace Stubs
             Return l.GetRange(a, b - a)
         End Function
 
+        Private Shared ReadOnly 区切り語 As String() = {"AND", "OR", "NOT", "SELECT", "SET", "WHERE", "THEN", "ELSE", "WHEN", "END", "AS", "ON", "BY", "HAVING", "FROM", "IS", "LIKE", "BETWEEN", "IN", "CASE"}
+
+        ''' <summary>
+        ''' Access の a &amp; b は Null を空文字として繋ぐ。SQLite の || は Null になるので、&amp; の各項を ifnull(項, '') で包む
+        ''' (&amp; は算術より弱く、比較・カンマ・キーワードより強い)
+        ''' </summary>
+        Private Shared Function 連結(ByVal l As List(Of 字句)) As List(Of 字句)
+            If Not l.Any(Function(t) t.Is記号("&")) Then Return l
+            ' 括弧の組を一つの項目にまとめ (中は再帰で処理)、深さ 0 の項目の並びにする
+            Dim 項目 As New List(Of List(Of 字句))
+            Dim i As Integer = 0
+            While i < l.Count
+                If l(i).Is記号("(") Then
+                    Dim 深さ As Integer = 0, j As Integer = i
+                    For j = i To l.Count - 1
+                        If l(j).Is記号("(") Then 深さ += 1
+                        If l(j).Is記号(")") Then 深さ -= 1
+                        If 深さ = 0 Then Exit For
+                    Next
+                    If j >= l.Count Then j = l.Count - 1
+                    Dim 組 As New List(Of 字句) From {l(i)}
+                    組.AddRange(連結(部分(l, i + 1, j)))
+                    If l(j).Is記号(")") AndAlso j > i Then 組.Add(l(j))
+                    項目.Add(組)
+                    i = j + 1
+                Else
+                    項目.Add(New List(Of 字句) From {l(i)})
+                    i += 1
+                End If
+            End While
+            Dim 区切り As Func(Of List(Of 字句), Boolean) =
+                Function(x) x.Count = 1 AndAlso ((x(0).種類 = "op" AndAlso x(0).文字 <> "!" AndAlso x(0).文字 <> "." AndAlso x(0).文字 <> "+" AndAlso x(0).文字 <> "-" AndAlso x(0).文字 <> "*" AndAlso x(0).文字 <> "/") OrElse
+                                                   (x(0).種類 = "id" AndAlso 区切り語.Any(Function(w) x(0).Is語(w))))
+            Dim 結果 As New List(Of 字句)
+            Dim 項 As New List(Of 字句)
+            Dim 鎖 As New List(Of List(Of 字句))
+            Dim 鎖を出す As Action =
+                Sub()
+                    鎖.Add(項)
+                    If 鎖.Count = 1 Then
+                        結果.AddRange(項)
+                    Else
+                        For k As Integer = 0 To 鎖.Count - 1
+                            If k > 0 Then 結果.Add(New 字句("op", "&"))
+                            結果.Add(New 字句("w", " "))
+                            結果.Add(New 字句("id", "ifnull"))
+                            結果.Add(New 字句("op", "("))
+                            結果.AddRange(詰める(鎖(k)))
+                            結果.Add(New 字句("op", ","))
+                            結果.Add(New 字句("sq", ""))
+                            結果.Add(New 字句("op", ")"))
+                            結果.Add(New 字句("w", " "))
+                        Next
+                    End If
+                    鎖 = New List(Of List(Of 字句))
+                    項 = New List(Of 字句)
+                End Sub
+            For Each x In 項目
+                If x.Count = 1 AndAlso x(0).Is記号("&") Then
+                    鎖.Add(項)
+                    項 = New List(Of 字句)
+                ElseIf 区切り(x) Then
+                    鎖を出す()
+                    結果.AddRange(x)
+                Else
+                    項.AddRange(x)
+                End If
+            Next
+            鎖を出す()
+            Return 結果
+        End Function
+
         ''' <summary>字句を SQLite の文に書き出す</summary>
-        Private Shared Function 書出し(ByVal l As List(Of 字句), ByVal 引数名 As List(Of String), ByRef 引数番号 As Integer) As String
+        Private Shared Function 書出し(ByVal 字句列 As List(Of 字句), ByVal 引数名 As List(Of String), ByRef 引数番号 As Integer) As String
+            Dim l = 連結(字句列)
             Dim sb As New StringBuilder
             For i As Integer = 0 To l.Count - 1
                 Dim t = l(i)
