@@ -1,7 +1,7 @@
 Partial Public Class T3_4出荷スペースFrom
     Inherits System.Windows.Forms.Form
 
-    Private Sub スペース計算2B出荷スペース_Load(sender As Object, e As EventArgs)
+    Private Sub スペース計算2B出荷スペース_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dgv表示_チェック = 0
         ファイル確認()
 
