@@ -49,4 +49,23 @@ Public Class RenranoTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub R4_了承後は各ボタンがその画面を開く()
+        実行フォルダー準備()
+        Using f As New Renrano.Tera計算教メニューFrom()
+            表示(f)
+            f.使用条件承諾Cb.Checked = True
+            押す(f.設定の保存Bt)
+            モーダル画面を閉じる = True
+            Dim ボタンと画面 As New List(Of Tuple(Of Control, String)) From {
+                Tuple.Create(Of Control, String)(f.UtilitySoftBt, "RalveDex.Tera計算3_Uty0メニューF"),
+                Tuple.Create(Of Control, String)(f.入荷スペースBt, "RalveDex.T3_2入荷From"),
+                Tuple.Create(Of Control, String)(f.仕分機面積Bt, "設置面積計算.仕分機F")}
+            For Each b In ボタンと画面
+                押す(b.Item1)
+                Assert.Equal(b.Item2, 開いた画面.Last())
+            Next
+        End Using
+    End Sub
+
 End Class

@@ -9,6 +9,10 @@ Public Module テスト共通
     ''' <summary>表示されたメッセージ (MsgBox / MessageBox) の本文</summary>
     Public ReadOnly メッセージ As New List(Of String)
 
+    ''' <summary>True の間、ShowDialog で開いた画面を記録して閉じる</summary>
+    Public モーダル画面を閉じる As Boolean
+    Public ReadOnly 開いた画面 As New List(Of String)
+
     Private 監視 As Timer
 
     ''' <summary>新しい実行フォルダーを作り、そこを作業フォルダーにする</summary>
@@ -21,6 +25,8 @@ Public Module テスト共通
         If p.ExitCode <> 0 Then Throw New Exception("start.sh --layout に失敗")
         Environment.CurrentDirectory = Path.Combine(top, "work")
         メッセージ.Clear()
+        開いた画面.Clear()
+        モーダル画面を閉じる = False
         メッセージ監視開始()
     End Sub
 
@@ -43,6 +49,9 @@ Public Module テスト共通
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                     If f.GetType().Name = "MessageBoxForm" Then
                                         メッセージ.Add(メッセージ本文(f))
+                                        f.Close()
+                                    ElseIf モーダル画面を閉じる AndAlso f.Modal Then
+                                        開いた画面.Add(f.GetType().FullName)
                                         f.Close()
                                     End If
                                 Next

@@ -1,4 +1,4 @@
-Imports EIQ参考.Tera計算参考K1
+Imports RalveDex.T3_UtilitySoft
 Imports System.Data.OleDb
 Imports System.Drawing
 Imports ADODB
