@@ -178,9 +178,9 @@ Partial Public Class 配送センター規模計算_改5From
         '容積率の計算
         Dim 容積率 As Double
         容積率 = 全延べ床面積Tb.Text / Tera計算k1.敷地面積
-        容積率Tb.Text = Int((容積率 + 0.999) * 100)
+        容積率Tb.Text = Int(容積率 * 100 + 0.999)
         ' The warning label is visible only when the same displayed value exceeds 200.
-        If Int((容積率 + 0.999) * 100) > 200 Then
+        If Int(容積率 * 100 + 0.999) > 200 Then
             容積率注意Lb.Visible = True
         Else
             容積率注意Lb.Visible = False

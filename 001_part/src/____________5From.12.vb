@@ -593,7 +593,7 @@ Partial Public Class 配送センター規模計算_改5From
         End If
 
         ' This rounds up to a whole number. For example, 2000.3 becomes 2001.
-        Tera計算k1.母屋と庇投影面積計 = Int(Tera計算k1.母屋投影面積 + Tera計算k1.庇投影面積換算 + 0.99)
+        Tera計算k1.母屋と庇投影面積計 = Int(Tera計算k1.母屋投影面積 + Tera計算k1.庇投影加算面積 + 0.99)
         Tera計算k1.建屋合計投影面積 = Tera計算k1.母屋と庇投影面積計 + Tera計算k1.別棟建屋床面積
         ' The total is main building projected area × floors plus the annex's virtual floor area,
         ' not its plan area.

@@ -295,6 +295,10 @@ Partial Public Class 配送センター規模計算_改5From
         説明1From.Show()
     End Sub
 
+    Private Sub 機器イメージBt_Click(sender As Object, e As EventArgs) Handles 機器イメージBt.Click
+        Tera計算2_4説明_機器イメージ.Show()
+    End Sub
+
     Private Sub Dgv読込(TableName1 As String, chk As Integer)
         Dim 行 As Integer
         With Me
