@@ -605,9 +605,10 @@ Public Class Tera計算2用データ作成F
 
         SQL1文Tb.Text = cmd.CommandText
         da.Fill(Dt)
+        ' 列は表示する前に足す (Mono の DataGridView は結び付けた後に足した列を表示しない)
+        Dt.Columns.Add("EQ計")
         EIQM_Dgv.DataSource = Dt
         Dt.Rows.Add()
-        Dt.Columns.Add("EQ計")
         i = 0
         Do While (i <= 4)
             Dim 合計 As Double = 0

@@ -246,7 +246,8 @@ Partial Public Class 配送センター規模計算_改5From
                 If Cc = 0 Or Cc = 3 Then
                     .Columns(Cc).Width = 95
                 ElseIf Cc = 2 Then
-                    .Columns(Cc).Width = 3
+                    ' 列幅の最小は 5 (Windows は 5 に丸め、Mono は小さい値で例外)
+                    .Columns(Cc).Width = 5
                 Else
                     .Columns(Cc).Width = 45
                 End If

@@ -406,7 +406,8 @@ Partial Public Class 配送センター規模計算_改5From
         Dim ダンボールサイズ As Double
         Dim 余り容量 As Double
 
-        For j As Integer = 0 To 出荷梱包計算データDgv.RowCount - 1
+        ' 最後の行は新しい行の入力欄 (データの無い行) なので RowCount - 2 で止める
+        For j As Integer = 0 To 出荷梱包計算データDgv.RowCount - 2
             With 出荷梱包計算データDgv
                 If 出荷容積最大日Rb.Checked = True Then
                     B容量 = Me.出荷梱包計算データDgv.Item("B容計", j).Value
