@@ -294,8 +294,10 @@ Partial Public Class 配送センター規模計算_改5From
 
         If Kind = 0 Then
             出荷作業スペース_物量区分Label.Text = "ケース単位出荷分物量"
+            Tera計算k1.出荷単位 = "ケースデータ"
         Else
             出荷作業スペース_物量区分Label.Text = "バラ単位出荷分物量"
+            Tera計算k1.出荷単位 = "バラデータ"
         End If
 
         ' If no radio button is checked, 表示単位 keeps its value from the previous call.

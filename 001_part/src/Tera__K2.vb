@@ -186,7 +186,7 @@ Partial Public Class 配送センター規模計算_改5From
 
         発送先数tb.Text = 出荷データ_全出荷集計1Dgv(1, 0).Value
         アイテム数tb.Text = 出荷データ_全出荷集計1Dgv(2, 0).Value
-        出荷バラ数tb.Text = 出荷データ_全出荷集計1Dgv(4, 0).Value
+        出荷バラ数tb.Text = 出荷データ_全出荷集計1Dgv(5, 0).Value
         発送先件数tb.Text = 出荷データ_全出荷集計1Dgv(2, 0).Value
         Pic回数tb.Text = 出荷データ_全出荷集計1Dgv(2, 0).Value
         ケース出荷比率tb.Text = 出荷データ_全出荷集計1Dgv(2, 0).Value / 100

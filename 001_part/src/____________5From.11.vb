@@ -171,7 +171,7 @@ Partial Public Class 配送センター規模計算_改5From
                 プッシュバック棚スペース計算Dgv.Columns(i).DefaultCellStyle = NumericCellStyle
             Next
             Dim 保管アイテム数 As Integer = CInt(出荷ランクと保管設備割当Dgv(6, 13).Value)
-            Dim 保管PL数 As Integer = CInt(出荷ランクと保管設備割当Dgv(6, 13).Value)
+            Dim 保管PL数 As Integer = CInt(出荷ランクと保管設備割当Dgv(6, 20).Value)
             Dim 棚段数 As Integer = CInt(プッシュバック棚段数Tb.Text)
             プッシュバック棚スペース面積Tb.Text = 0
             プッシュバック棚スペース保管量Tb.Text = 0

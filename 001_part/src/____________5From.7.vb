@@ -28,7 +28,7 @@ Partial Public Class 配送センター規模計算_改5From
             Dフロー棚_間口有効奥行Tb.Text = 間口有効奥行
             Dフロー棚_間口有効高Tb.Text = 間口有効高
             Dフロー棚_間口有効容積Tb.Text = 間口有効容積
-            Dフロー棚_間口容積充填率Tb.Text = 間口計算容積
+            ADフロー棚_間口容積充填率Tb.Text = 間口計算容積
             Dフロー棚_棚当り計算容積Tb.Text = 棚当り計算容積
             ' Every tier counts here, e.g. 4 openings per tier × 5 tiers = 20.
             Dフロー棚_棚当り計算間口数Tb.Text = 棚段当り間口数 * 棚段数

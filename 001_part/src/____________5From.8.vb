@@ -259,9 +259,9 @@ Partial Public Class 配送センター規模計算_改5From
                 .Item(6, myrow).Value = C中量棚_棚当り平面積Tb.Text
             End If
             If Dフロー棚Rb.Checked Then
-                .Item(7, myrow).Value = Cフロー棚_棚当り平面積Tb.Text
+                .Item(7, myrow).Value = Dフロー棚_棚当り平面積Tb.Text
             Else
-                .Item(7, myrow).Value = C中量棚_棚当り平面積Tb.Text
+                .Item(7, myrow).Value = D中量棚_棚当り平面積Tb.Text
             End If
             myrow = 17
             For myCol = 3 To 7
@@ -291,9 +291,9 @@ Partial Public Class 配送センター規模計算_改5From
                 .Item(6, myrow).Value = C中量棚_面積倍率Tb.Text
             End If
             If Dフロー棚Rb.Checked Then
-                .Item(7, myrow).Value = Cフロー棚_面積倍率Tb.Text
+                .Item(7, myrow).Value = Dフロー棚_面積倍率Tb.Text
             Else
-                .Item(7, myrow).Value = C中量棚_面積倍率Tb.Text
+                .Item(7, myrow).Value = D中量棚_面積倍率Tb.Text
             End If
             myrow = 19
             For myCol = 3 To 7
