@@ -172,12 +172,20 @@ Public Class PartTests
     End Sub
 
     <Fact>
-    Public Sub P2_全計算は全データを選ぶと断る()
+    Public Sub P2_全計算は全データを断り在庫アイテム数設定は増分比率100以下を断る()
         準備(入力.データ作成後)
         Using f = 規模計算画面("全データ")
             押す(f.全計算開始Tb)
             Assert.Contains("全データは選択不可、全データを見るときは「Tera計算２データ加工」で", メッセージ)
             Assert.Equal("全計算開始ボタンを押して下さい！！", f.Label385.Text)
+            Assert.Equal(0, f.在庫物量推定Dgv.RowCount)
+
+            ' 増分比率 100 では在庫アイテム数だけ改め (38)、在庫量は計算しない
+            f.出荷日ComB.Text = "2024/05/13"
+            f.アイテム増分比率Tb.Text = "100"
+            押す(f.全在庫アイテム数設定Bt)
+            Assert.Contains("アイテム増分比率は100以上を設定してください", メッセージ)
+            Assert.Equal("38", f.全在庫アイテム数Tb.Text)
             Assert.Equal(0, f.在庫物量推定Dgv.RowCount)
         End Using
     End Sub
