@@ -197,7 +197,7 @@ Partial Public Class Tera計算参考_従来計算F
             ' and lightest single delivery.
             MySQL = "SELECT T000_出荷データ.出荷日, T000_出荷データ.出荷先, Count(T000_出荷データ.行連番) AS 行連番のカウント, Sum(T000_出荷データ.[バラ数]) AS バラ数の合計 FROM T000_出荷データ GROUP BY T000_出荷データ.出荷日, T000_出荷データ.出荷先 ORDER BY Count(T000_出荷データ.行連番) DESC;"
             作業Dgv読込1(MyTable, MySQL)
-            MyCol = 2 : MyRow = 5 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(2, 1).Value
+            MyCol = 2 : MyRow = 5 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(2, 0).Value
             MyCol = 3 : MyRow = 5 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(2, 作業Dgv.RowCount - 2).Value
 
         End With
