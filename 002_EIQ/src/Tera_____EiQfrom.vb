@@ -61,7 +61,7 @@ Partial Public Class Tera計算参考_EIQFrom
         End With
     End Sub
 
-    Private Sub Tera計算EIQ_Load(sender As Object, e As EventArgs)
+    Private Sub Tera計算EIQ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
         '  　マスタデータファイル群    
