@@ -1,7 +1,7 @@
 Partial Public Class T3_4出荷スペースFrom
     Inherits System.Windows.Forms.Form
 
-    Private Sub スペース計算2B出荷スペース_Load(sender As Object, e As EventArgs)
+    Private Sub スペース計算2B出荷スペース_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dgv表示_チェック = 0
         ファイル確認()
 
@@ -279,12 +279,12 @@ Partial Public Class T3_4出荷スペースFrom
                     .Item(9, j).Value = K9
                 End If
                 If f1 = "パレット1100*1100" Then
-                    k11 = 段ボールPL化トラック積載容量(d2, "")
+                    k11 = 段ボールPL化トラック積載容量(d2, "PL数/車")
                     .Item(3, j).Value = k11
-                    K4 = 段ボールPL化トラック積載容量(d2, "") * f2
-                    K6 = 段ボールPL化トラック積載容量(d2, "")
-                    K7 = 段ボールPL化トラック積載容量(d2, "")
-                    K9 = 段ボールPL化トラック積載容量(d2, "") + 10
+                    K4 = 段ボールPL化トラック積載容量(d2, "計算積付容積/車") * f2
+                    K6 = 段ボールPL化トラック積載容量(d2, "実PL面積/車")
+                    K7 = 段ボールPL化トラック積載容量(d2, "空PL面積/車")
+                    K9 = 段ボールPL化トラック積載容量(d2, "積付時間/車") + 10
 
                     .Item(4, j).Value = K4
                     .Item(6, j).Value = K6
@@ -299,10 +299,10 @@ Partial Public Class T3_4出荷スペースFrom
                         f1 = "カゴ台車850*650"
                     End If
                     k12 = トラック別搬送機器積載数(d2, f1)
-                    k11 = 輸送機器仕様(f1, "夫々")
+                    k11 = 輸送機器仕様(f1, "内寸容積")
                     K3 = k12 * k11 * f2
-                    K6 = k12 * 輸送機器仕様(f1, "夫々")
-                    K7 = k12 * 輸送機器仕様(f1, "夫々")
+                    K6 = k12 * 輸送機器仕様(f1, "平面積")
+                    K7 = k12 * 輸送機器仕様(f1, "折りたたみm2")
                     k13 = トラック別搬送機器積載時間(d2, f1)
 
                     .Item(3, j).Value = k12
