@@ -194,7 +194,7 @@ Partial Public Class Tera計算参考_EIQFrom
 
         If EIQ_バラ出荷行数Rb.Checked = True Then 出荷設備選択KEY = "B行"
         If EIQ_バラ出荷バラ数Rb.Checked = True Then 出荷設備選択KEY = "Bバ"
-        If EIQ_バラ出荷バラ数Rb.Checked = True Then 出荷設備選択KEY = "Bケ"
+        If EIQ_バラ出荷ケース数Rb.Checked = True Then 出荷設備選択KEY = "Bケ"
         If EIQ_バラ出荷PL数Rb.Checked = True Then 出荷設備選択KEY = "BPL"
         If EIQ_バラ出荷容積Rb.Checked = True Then 出荷設備選択KEY = "B容"
         If EIQ_バラ出荷重量Rb.Checked = True Then 出荷設備選択KEY = "B重"

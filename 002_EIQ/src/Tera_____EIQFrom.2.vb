@@ -193,7 +193,7 @@ Partial Public Class Tera計算参考_EIQFrom
         If EIQ_ケース出荷重量Rb.Checked = True Then f順位 = "C重"
         If EIQ_バラ出荷行数Rb.Checked = True Then f順位B = "B行"
         If EIQ_バラ出荷バラ数Rb.Checked = True Then f順位B = "Bバ"
-        If EIQ_バラ出荷バラ数Rb.Checked = True Then f順位B = "Bケ"
+        If EIQ_バラ出荷ケース数Rb.Checked = True Then f順位B = "Bケ"
         If EIQ_バラ出荷PL数Rb.Checked = True Then f順位B = "BPL"
         If EIQ_バラ出荷容積Rb.Checked = True Then f順位B = "B容"
         If EIQ_バラ出荷重量Rb.Checked = True Then f順位B = "B重"
@@ -312,7 +312,7 @@ Partial Public Class Tera計算参考_EIQFrom
             項目 = EIQ表表示項目Cb.Text
             '項目別に切り分け　→　
 
-            For kk As Integer = 1 To g1
+            For kk As Integer = 0 To g1
                 For ll As Integer = 1 To f1
                     ' The crosstab gives DBNull where an item and destination share no shipment,
                     ' and those cells stay blank.
@@ -323,7 +323,7 @@ Partial Public Class Tera計算参考_EIQFrom
                     jj = 作業Dgv.Item(0, kk).Value
                     ii = 作業Dgv.Columns(ll).HeaderText
                     ' Maps an item rank to a column from 1 to 表示列数.
-                    ii = ii Mod 表示列数 + 1
+                    ii = (ii - 1) Mod 表示列数 + 1
 
                     ' Counts are shown as they are. Other measures are rounded half up to three
                     ' decimals, so 2.34567 becomes 2.346.

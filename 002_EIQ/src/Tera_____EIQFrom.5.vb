@@ -466,13 +466,12 @@ Partial Public Class Tera計算参考_EIQFrom
 
     Private Sub フロー図作成ケース出荷()
 
-        ' The checks run in order, so a later match overwrites an earlier label. When 抽出_ケースRb is
-        ' checked, the label ends as ケース換算.
+        ' The checks run in order, so a later match overwrites an earlier label.
         If 抽出_行数Rb.Checked = True Then
             Frケース出荷表示単位Tb.Text = "行数"
         End If
-        If 抽出_ケースRb.Checked = True Then
-            Frケース出荷表示単位Tb.Text = "ケース"
+        If 抽出_バラRb.Checked = True Then
+            Frケース出荷表示単位Tb.Text = "バラ換算"
         End If
         If 抽出_ケースRb.Checked = True Then
             Frケース出荷表示単位Tb.Text = "ケース換算"
