@@ -33,7 +33,7 @@ layout() {
   (cd "$here/Tera計算Data" && find . -type f | sed 's#^\./##') | while read -r f; do
     local name="$data\\${f//\//\\}"
     case "$f" in
-      *.accdb.sql) sqlite3 -cmd "PRAGMA user_version = 1;" "$work/${name%.sql}" < "$here/Tera計算Data/$f" ;;
+      *.accdb.sql) { echo "BEGIN;"; cat "$here/Tera計算Data/$f"; echo "COMMIT;"; } | sqlite3 -cmd "PRAGMA user_version = 1;" "$work/${name%.sql}" ;;
       *) cp "$here/Tera計算Data/$f" "$work/$name" ;;
     esac
   done
