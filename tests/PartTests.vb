@@ -156,6 +156,7 @@ Public Class PartTests
             Assert.Equal(CStr(在庫 - 38), f.出荷無しアイテム数Tb.Text)
             Dim g = f.在庫物量推定Dgv
             Assert.Equal(在庫, 値(g, 6, 1))
+            Assert.Equal(値(g, 1, 2) * 値(g, 1, 9), 値(g, 1, 12), 9)        ' 在庫数 = 出荷数(日) × 設定在庫(日)
             Assert.Equal(値(f.出荷Iランク別集計Dgv, 5, 1) + 在庫 - 38, 値(g, 5, 1))   ' D ランクに出荷の無いアイテムを足す
             ' 設定在庫日数 = (安全 + Frz) と最大の中間 × 倍率
             Assert.Equal(Int((2 + 0 + (11 - 2) / 2) * CDbl(f.安定運用時在庫の倍率Tb.Text) / 100 * 10) / 10, CDbl(f.I_A1設定在庫日数Tb.Text), 9)
@@ -219,8 +220,13 @@ Public Class PartTests
             Assert.Equal("ドーリー台車51型", c.Item(2, 1).Value)
             Assert.Equal(16 * 4 * CDbl(f.出荷方法1輸送機器積載率Tb.Text) / 100, 値(c, 5, 1), 9)
             Assert.True(CDbl(f.段ボール数計L.Text) > 0)
-            Assert.True(CDbl(f.出荷スペース面積Tb.Text) >= 1)
-            Assert.True(CDbl(f.出荷バース数Tb.Text) >= 1)
+            ' 出荷方法1 ケース単位: 車台数 = 容積 / 積載容積、面積 = ピーク時台数 × (仮置 + 空輸送機器 + 空コンテナ) × 倍率
+            Dim r = f.出荷スペース計算結果Dgv
+            Assert.Equal(値(r, 7, 1) / 値(d, 4, 1), 値(r, 13, 1), 9)
+            Assert.Equal(値(r, 14, 1) * (値(d, 6, 1) + 値(d, 7, 1)) * CDbl(f.出荷面積倍率Tb.Text) / 100, 値(r, 23, 1), 9)
+            Assert.True(値(r, 23, 10) > 0)
+            Assert.Equal(CStr(Int(値(r, 23, 10) + 0.99999)), f.出荷スペース面積Tb.Text)
+            Assert.Equal(CStr(Int(値(r, 16, 10) + 0.99999)), f.出荷バース数Tb.Text)
         End Using
         Assert.Empty(メッセージ)
     End Sub
