@@ -7,6 +7,7 @@ Imports 配送センター規模計算
 ''' 見本の 出荷データ.xlsx から一度だけ作り、データベースを写しておく。見本以外なので 出荷データチェック は表を作った後に断る。
 ''' </summary>
 Public Class Part入力
+    Implements IDisposable
 
     ''' <summary>Rennevik が作った後のデータベース</summary>
     Public ReadOnly Rennevik後 As String
@@ -32,6 +33,11 @@ Public Class Part入力
         End Using
         データ作成後 = IO.Path.GetTempFileName()
         IO.File.Copy(PartTests.DB, データ作成後, True)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        IO.File.Delete(Rennevik後)
+        IO.File.Delete(データ作成後)
     End Sub
 End Class
 
