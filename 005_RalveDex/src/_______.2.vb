@@ -60,7 +60,7 @@ Partial Public Class トラック軌道計算From
     ''' Order matters: the sheets fill トラック寸法Dgv before the combo is built from it, and the combo
     ''' text must be set before 画面規定設定 matches on it.
     ''' </summary>
-    Private Sub トラック軌跡図_Load(sender As Object, e As EventArgs)
+    Private Sub トラック軌跡図_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         使用期限L.Text = "使用期限：" & 使用期限
         著作権L.Text = "著作権：" & 会社 & " " & 著作権
