@@ -59,4 +59,64 @@ Public Class RalveDexU4U6Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub U5_リーチ型の型式からRを求め再計算は未記入と範囲外を知らせる()
+        起動準備()
+        Using f As New 積付通路幅計算From()
+            表示(f)
+            Assert.Equal(3, f.車種Cbox.Items.Count)
+            Assert.Equal("RB10", f.車種Cbox.Text)
+            Assert.Equal("390", f.BOTb.Text)
+            Assert.Equal("898", f.R2Tb.Text)
+            Assert.Equal("2858", f.RTb.Text)
+            f.PDTb.Text = "1200"
+            押す(f.Text再計算Tb)
+            Assert.Equal("979", f.R2Tb.Text)
+            Assert.Equal("2939", f.RTb.Text)
+            f.CTb.Text = "600"
+            押す(f.Text再計算Tb)
+            f.CTb.Text = ""
+            押す(f.Text再計算Tb)
+            Assert.Equal({"クリアランス誤記入？", "クリアランス未記入"}, メッセージ)
+            Assert.Equal("2939", f.RTb.Text)
+            押す(f.リーチ閉じるBt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub U5_閉じてからもう一度開ける()
+        起動準備()
+        Dim f As New 積付通路幅計算From()
+        表示(f)
+        押す(f.リーチ閉じるBt)
+        f.Dispose()
+        Using f2 As New 積付通路幅計算From()
+            表示(f2)
+            Assert.Equal("RB10", f2.車種Cbox.Text)
+            押す(f2.リーチ閉じるBt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub U6_出荷日を選び開始でEランク別コンテナ数とPL換算を出す()
+        起動準備()
+        Using f As New バラ出荷コンテナ計算F()
+            表示(f)
+            Assert.Equal(7, f.出荷日Cb.Items.Count)
+            Assert.Equal("2023/04/03", f.出荷日Cb.Text)
+            Assert.Equal("0.0335", f.出荷コンテナ計算容積Tb.Text)
+            押す(f.コンテナ容積計算_開始)
+            Assert.Empty(メッセージ)
+            Assert.Equal("10", f.K1_I_計Tb.Text)
+            Assert.Equal("10", f.K1_E_計Tb.Text)
+            Assert.Equal(22.0, CDbl(f.コンテナ容積計算コンテナ数Dgv(5, 5).Value))
+            Assert.Equal(18.0, CDbl(f.コンテナ容積計算コンテナ数Dgv(4, 5).Value))
+            Assert.Equal("22", f.実コンテナ数L.Text)
+            Assert.Equal("0.7", f.実コンテナPL換算L.Text)
+            Assert.Equal("0.1", f.空コンテナPL換算L.Text)
+            f.バラ出荷容器_四捨五入Rb.Checked = True
+            Assert.Equal("18", f.実コンテナ数L.Text)
+        End Using
+    End Sub
+
 End Class

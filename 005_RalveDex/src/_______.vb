@@ -474,4 +474,12 @@ Public Class 積付通路幅計算From
 
     End Sub
 
+    ''' <summary>
+    ''' データ読込_Chk は共通モジュールの値なので、閉じる時に戻す。戻さないと次に開く画面の
+    ''' InitializeComponent で、空の表のまま ラジオボタンChk が走る。
+    ''' </summary>
+    Private Sub 積付通路幅計算From_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        データ読込_Chk = 0
+    End Sub
+
 End Class

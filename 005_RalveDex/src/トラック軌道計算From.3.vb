@@ -108,6 +108,7 @@ Partial Public Class トラック軌道計算From
                     Next
                 Next
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+                '車種の列と見出しの2行はスクロールしても見えるように
                 .Columns(1).Frozen = True
                 .Rows(1).Frozen = True
             End With
