@@ -119,4 +119,35 @@ Public Class RalveDexU4U6Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub U5_カウンター型も選んだ型式でRを求め再計算と一致しリーチ型は自力入力で再計算できる()
+        起動準備()
+        Using f As New 積付通路幅計算From()
+            表示(f)
+            f.カウンター3輪型Rb.Checked = True
+            Assert.Equal("FB10-3", f.車種Cbox.Text)
+            Assert.Equal("1230", f.R2Tb.Text)
+            Assert.Equal("3130", f.RTb.Text)
+            f.カウンター4輪型Rb.Checked = True
+            Assert.Equal("FD15", f.車種Cbox.Text)
+            Assert.Equal("3915", f.RTb.Text)
+            押す(f.Text再計算Tb)
+            Assert.Equal("3915", f.RTb.Text)
+            f.リーチ型Rb.Checked = True
+            押す(f.Text数値クリアBt)
+            f.車体全幅Tb.Text = "1090"
+            f.R1Tb.Text = "1650"
+            f.PWTb.Text = "1200"
+            f.PDTb.Text = "1000"
+            f.RSTb.Text = "620"
+            f.FOTb.Text = "210"
+            f.CTb.Text = "250"
+            押す(f.Text再計算Tb)
+            Assert.Equal("410", f.BOTb.Text)
+            Assert.Equal("841", f.R2Tb.Text)
+            Assert.Equal("2991", f.RTb.Text)
+            押す(f.リーチ閉じるBt)
+        End Using
+    End Sub
+
 End Class

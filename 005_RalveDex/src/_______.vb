@@ -282,6 +282,11 @@ Public Class 積付通路幅計算From
                         CTb.ReadOnly = False
                         CTb.BackColor = BackColor.Bisque
 
+                        Dim R2 = Math.Sqrt((PW / 2) ^ 2 +
+                                      (PD + BO) ^ 2)
+                        Dim R = R1 + R2 + C * 2
+                        R2Tb.Text = Int(R2 + 0.5)
+                        RTb.Text = Int(R + 0.5)
                     End If
                     If カウンター4輪型Rb.Checked = True Then
                         リーチストロークL.Visible = False
@@ -388,8 +393,9 @@ Public Class 積付通路幅計算From
         RS = RSTb.Text
         FO = FOTb.Text
         C = CTb.Text
-        ' BO is read from the display box, not recomputed from RS and FO. It holds whatever
-        ' TextBox表示 last wrote there.
+        ' BO is recomputed as TextBox表示 does: RS - FO for the reach type, 0 for the counter types
+        ' (their BOTb is hidden). The box is empty after Text数値クリアBt.
+        If リーチ型Rb.Checked = True Then BOTb.Text = RS - FO Else BOTb.Text = 0
         BO = BOTb.Text
 
         If リーチ型Rb.Checked = True Then
