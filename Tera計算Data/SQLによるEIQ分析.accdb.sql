@@ -1,5 +1,4 @@
 -- バラ出荷コンテナ計算F (005) が開く SQLによるEIQ分析.accdb の、前もって有るべきテーブル (start.sh が SQLite に読み込む)
-BEGIN;
 -- My_コンテナ仕様: 折り畳みコンテナの仕様 (mm, m3)。PL は 1100×1100、PL高 125 を含め全高 1800 以下に積む
 CREATE TABLE My_コンテナ仕様 (ID INTEGER, 型式 TEXT, 外寸幅 INTEGER, 外寸奥行 INTEGER, 標準積載数 INTEGER, 有効容積 REAL, 外寸高 INTEGER, 内寸幅 INTEGER, 内寸奥行 INTEGER, 内寸高 INTEGER, 容積 REAL, 折り畳み高 INTEGER, 置き本数 INTEGER, 段数 INTEGER, 控除積載数 INTEGER, 実PL全高 INTEGER, 実PL積載数 INTEGER, 実PL全高2 INTEGER, 実PL積載数2 INTEGER, 空PL全高 INTEGER);
 INSERT INTO My_コンテナ仕様 VALUES (1, '31型', 470, 340, 30, 0.0296, 275, 430, 306, 250, 0.0329, 70, 6, 6, 30, 1775, 36, 1735, 138, 1735);
@@ -401,4 +400,3 @@ INSERT INTO T000_出荷データ VALUES (192, 'バラ_出荷コンテナ');
 INSERT INTO T400_EIQ加工データ VALUES ('2023/04/09', 192, 'D', 'A2', 'I04', 'S10', 1, 11, 0.4583, 0.00764, 0.044, 4.4);
 INSERT INTO T000_出荷データ VALUES (193, 'バラ_段ボール');
 INSERT INTO T400_EIQ加工データ VALUES ('2023/04/09', 193, 'D', 'C', 'I08', 'S10', 1, 3, 0.125, 0.00208, 0.0105, 1.2);
-COMMIT;
