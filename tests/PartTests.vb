@@ -41,8 +41,14 @@ Public Class Part入力
     End Sub
 End Class
 
+''' <summary>Part入力 を一度だけ作り、001 のテストとメニューのテストで共に使う</summary>
+<CollectionDefinition("001の入力")>
+Public Class Part入力コレクション
+    Implements ICollectionFixture(Of Part入力)
+End Class
+
+<Collection("001の入力")>
 Public Class PartTests
-    Implements IClassFixture(Of Part入力)
 
     Public Const DB As String = "C:\Tera計算Data\Tera計算.accdb"
     Private ReadOnly 入力 As Part入力
