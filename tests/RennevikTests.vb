@@ -66,6 +66,27 @@ Public Class RennevikTests
     End Sub
 
     <Fact>
+    Public Sub N1_出荷日が表の列数より多くても全ての日と縦計を出す()
+        実行フォルダー準備()
+        ' 見本の出荷日を 12 日に散らす
+        Using p As New ExcelPackage(New IO.FileInfo("C:\Tera計算Data\出荷データ.xlsx"))
+            Dim ws = p.Workbook.Worksheets(1)
+            Dim 列 = Enumerable.Range(1, ws.Dimension.End.Column).First(Function(c) CStr(ws.Cells(1, c).Value) = "出荷日")
+            For r = 2 To ws.Dimension.End.Row
+                ws.Cells(r, 列).Value = New DateTime(2024, 4, 1).AddDays(r Mod 12)
+            Next
+            p.Save()
+        End Using
+        一括処理済み()
+        Using f As New Rennevik.Rennevik_出荷データ加工F()
+            表示(f)
+            Assert.Equal(12, 表("SELECT * FROM T120_ケース出荷集計").Rows.Count)
+            Assert.Equal("縦計", f.ケース出荷Dgv.Item(0, 13).Value)
+            Assert.Equal(CDbl(表("SELECT Sum(行数) FROM T120_ケース出荷集計").Rows(0)(0)), CDbl(f.ケース出荷Dgv.Item(3, 13).Value))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub N1_ケース出荷の縦計は全ての日を足す()
         実行フォルダー準備()
         一括処理済み()

@@ -203,7 +203,7 @@ Partial Public Class Rennevik_出荷データ加工F
             .ColumnCount = r
             'データグリッドビューのセル幅を指定するselect文の準備
             C = 作業Dgv.Rows.Count  '作業テーブルの行数を取得
-            .RowCount = r - 1       '行数：表の抽出条件のレコード数の総数を指定
+            .RowCount = C + 1       '行数：表の抽出条件のレコード数の総数を指定
 
             '作業テーブルの見出しをデータグリッドビューの見出しにコピー
             For j = 0 To r - 1
