@@ -105,4 +105,27 @@ Public Class EIQ従来計算Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub E4_特性の最大は降順に並べた先頭の値()
+        実行フォルダー準備()
+        ' 一行だけ、どの項目も他より大きい値にする
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "C:\Tera計算Data\Tera計算.accdb"))
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("UPDATE T000_出荷データ SET ケース入数 = 999, ケース容積 = 9.9, ケース重量 = 99.9, PLケース積付数 = 888 WHERE 行連番 = (SELECT Min(行連番) FROM T000_出荷データ)", cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        K1.chk1 = 0
+        K1.Chk2 = 0
+        Using f As New EIQ参考.Tera計算参考_従来計算F()
+            表示(f)
+            With f.全データ集計から見た特性Dgv
+                Assert.Equal(999.0, CDbl(.Item(2, 1).Value))
+                Assert.Equal(9.9, CDbl(.Item(2, 2).Value))
+                Assert.Equal(99.9, CDbl(.Item(2, 3).Value))
+                Assert.Equal(888.0, CDbl(.Item(2, 4).Value))
+            End With
+        End Using
+    End Sub
+
 End Class

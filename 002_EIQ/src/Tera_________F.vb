@@ -171,25 +171,25 @@ Partial Public Class Tera計算参考_従来計算F
             作業Dgv読込1(MyTable, MySQL)
             ' Each query sorts descending, so the 最大 column takes its value from the top of the
             ' result and the 最小 column from the bottom.
-            MyCol = 2 : MyRow = 1 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(1, 1).Value
+            MyCol = 2 : MyRow = 1 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(1, 0).Value
             MyCol = 3 : MyRow = 1 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(1, 作業Dgv.RowCount - 2).Value
 
             MyTable = "ケース容積"
             MySQL = "SELECT T000_出荷データ.[アイテム], T000_出荷データ.[ケース容積] FROM T000_出荷データ  ORDER BY T000_出荷データ.[ケース容積] DESC;"
             作業Dgv読込1(MyTable, MySQL)
-            MyCol = 2 : MyRow = 2 : .Item(MyCol, MyRow).Value = String.Format("{0,7:#.##0}", 作業Dgv.Item(1, 1).Value)
+            MyCol = 2 : MyRow = 2 : .Item(MyCol, MyRow).Value = String.Format("{0,7:#.##0}", 作業Dgv.Item(1, 0).Value)
             MyCol = 3 : MyRow = 2 : .Item(MyCol, MyRow).Value = String.Format("{0,7:#.##0}", 作業Dgv.Item(1, 作業Dgv.RowCount - 2).Value)
 
             MyTable = "ケース重量"
             MySQL = "SELECT T000_出荷データ.出荷日, T000_出荷データ.[ケース重量] FROM T000_出荷データ ORDER BY T000_出荷データ.[ケース重量] DESC;"
             作業Dgv読込1(MyTable, MySQL)
-            MyCol = 2 : MyRow = 3 : .Item(MyCol, MyRow).Value = String.Format("{0,7:#.#0}", 作業Dgv.Item(1, 1).Value)
+            MyCol = 2 : MyRow = 3 : .Item(MyCol, MyRow).Value = String.Format("{0,7:#.#0}", 作業Dgv.Item(1, 0).Value)
             MyCol = 3 : MyRow = 3 : .Item(MyCol, MyRow).Value = String.Format("{0,7:#.#0}", 作業Dgv.Item(1, 作業Dgv.RowCount - 2).Value)
 
             MyTable = "PL積付数"
             MySQL = "SELECT T000_出荷データ.出荷日, T000_出荷データ.PLケース積付数 FROM T000_出荷データ ORDER BY T000_出荷データ.PLケース積付数 DESC;"
             作業Dgv読込1(MyTable, MySQL)
-            MyCol = 2 : MyRow = 4 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(1, 1).Value
+            MyCol = 2 : MyRow = 4 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(1, 0).Value
             MyCol = 3 : MyRow = 4 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(1, 作業Dgv.RowCount - 2).Value
 
             MyTable = "行数/出荷先"
