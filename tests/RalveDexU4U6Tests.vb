@@ -6,15 +6,9 @@ Imports RalveDex
 ''' </summary>
 Public Class RalveDexU4U6Tests
 
-    ''' <summary>プログラムフォルダー (Environment.CurrentDirectory) は起動時に一度だけ読まれるので、起動と同じく合わせる</summary>
-    Private Sub 起動準備()
-        実行フォルダー準備()
-        T3_UtilitySoft.MyPath = Environment.CurrentDirectory
-    End Sub
-
     <Fact>
     Public Sub U4_車種を選び計算開始で車体座標とクリアランスと軌跡図を出す()
-        起動準備()
+        実行フォルダー準備()
         Using f As New トラック軌道計算From()
             表示(f)
             Assert.Equal(9, f.車種選択Cb.Items.Count)
@@ -39,7 +33,7 @@ Public Class RalveDexU4U6Tests
 
     <Fact>
     Public Sub U4_三角関数の説明は第2象限の点を旋回させ閉じるボタンで閉じる()
-        起動準備()
+        実行フォルダー準備()
         Using f As New トラック軌道計算From()
             表示(f)
             押す(f.三角関数_説明開始Bt)
@@ -61,7 +55,7 @@ Public Class RalveDexU4U6Tests
 
     <Fact>
     Public Sub U5_リーチ型の型式からRを求め再計算は未記入と範囲外を知らせる()
-        起動準備()
+        実行フォルダー準備()
         Using f As New 積付通路幅計算From()
             表示(f)
             Assert.Equal(3, f.車種Cbox.Items.Count)
@@ -85,7 +79,7 @@ Public Class RalveDexU4U6Tests
 
     <Fact>
     Public Sub U5_閉じてからもう一度開ける()
-        起動準備()
+        実行フォルダー準備()
         Dim f As New 積付通路幅計算From()
         表示(f)
         押す(f.リーチ閉じるBt)
@@ -99,7 +93,7 @@ Public Class RalveDexU4U6Tests
 
     <Fact>
     Public Sub U6_出荷日を選び開始でEランク別コンテナ数とPL換算を出す()
-        起動準備()
+        実行フォルダー準備()
         Using f As New バラ出荷コンテナ計算F()
             表示(f)
             Assert.Equal(7, f.出荷日Cb.Items.Count)
@@ -121,7 +115,7 @@ Public Class RalveDexU4U6Tests
 
     <Fact>
     Public Sub U5_カウンター型も選んだ型式でRを求め再計算と一致しリーチ型は自力入力で再計算できる()
-        起動準備()
+        実行フォルダー準備()
         Using f As New 積付通路幅計算From()
             表示(f)
             f.カウンター3輪型Rb.Checked = True

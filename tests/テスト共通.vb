@@ -14,16 +14,22 @@ Public Module テスト共通
     Public ReadOnly 開いた画面 As New List(Of String)
 
     Private 監視 As Timer
+    Private 前の実行フォルダー As String
 
     ''' <summary>新しい実行フォルダーを作り、そこを作業フォルダーにする</summary>
     <MethodImpl(MethodImplOptions.NoInlining)>
     Public Sub 実行フォルダー準備()
+        ' 前のテストの実行フォルダーは消す
+        If 前の実行フォルダー IsNot Nothing Then Directory.Delete(前の実行フォルダー, True)
         Dim top As String = Path.Combine(Path.GetTempPath(), "tera_test_" & Guid.NewGuid().ToString("N"))
+        前の実行フォルダー = top
         Dim リポジトリ As String = リポジトリの場所()
         Dim p = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(リポジトリ, "start.sh") & """ --layout """ & top & """") With {.UseShellExecute = False})
         p.WaitForExit()
         If p.ExitCode <> 0 Then Throw New Exception("start.sh --layout に失敗")
         Environment.CurrentDirectory = Path.Combine(top, "work")
+        ' プログラムフォルダー (MyPath) は起動時に一度だけ読まれるので、起動と同じく合わせる
+        RalveDex.T3_UtilitySoft.MyPath = Environment.CurrentDirectory
         メッセージ.Clear()
         開いた画面.Clear()
         モーダル画面を閉じる = False
