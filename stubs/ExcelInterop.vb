@@ -28,9 +28,6 @@ Namespace Microsoft.Office.Interop.Excel
                 wb.Close()
             Next
         End Sub
-        Friend Sub 除く(ByVal wb As Workbook)
-            ブック一覧.Remove(wb)
-        End Sub
     End Class
 
     Public Class Workbook
