@@ -62,6 +62,8 @@ Public Class RalveDexU1U3Tests
             Assert.Equal(80.0, CDbl(g.Item(14, 2).Value), 3)    ' 荷降し 100 分 × 70% + 10
             Assert.Equal("1.7", f.入荷バース計Tb.Text)
             Assert.Equal("154.0", f.入荷スペース面積Tb.Text)
+            押す(f.スペース計算1入荷_閉じるTb)
+            Assert.True(f.IsDisposed)
         End Using
     End Sub
 
@@ -95,9 +97,11 @@ Public Class RalveDexU1U3Tests
             Assert.Equal(4.1769, CDbl(g.Item(11, 1).Value), 4)   ' カゴ台車850*650 6 台 × 0.7735 m3 × 90%
             Assert.Equal(72.0, CDbl(g.Item(12, 2).Value), 6)     ' ドーリー台車40型 16 台 × 5 個 × 90%
             Assert.Equal(0.927, CDbl(g.Item(16, 10).Value), 3)
-            Assert.Equal(26.716, CDbl(g.Item(23, 10).Value) * 1, 2)
+            ' 方法3 は 4Tアルミバン の直積み輸送: 仮置面積はそのトラックの行から読む
+            Assert.Equal(13.27, CDbl(f.出荷コンテナ計算Dgv.Item(6, 3).Value), 2)
+            Assert.Equal(27.231, CDbl(g.Item(23, 10).Value), 2)
             Assert.Equal("1", f.出荷バース数Tb.Text)
-            Assert.Equal("27", f.出荷スペース面積Tb.Text)
+            Assert.Equal("28", f.出荷スペース面積Tb.Text)      ' 27.23 m2 を切上げ
         End Using
     End Sub
 

@@ -127,6 +127,17 @@ Public Class RalveDexU4U6Tests
             Assert.Equal("3915", f.RTb.Text)
             押す(f.Text再計算Tb)
             Assert.Equal("3915", f.RTb.Text)
+            ' 手で入れたカウンター型 (リーチストロークの欄は空で隠れている)
+            押す(f.Text数値クリアBt)
+            f.車体全幅Tb.Text = "1100"
+            f.R1Tb.Text = "2000"
+            f.PWTb.Text = "1100"
+            f.PDTb.Text = "1100"
+            f.FOTb.Text = "420"
+            f.CTb.Text = "200"
+            押す(f.Text再計算Tb)
+            Assert.Empty(メッセージ)
+            Assert.Equal("3956", f.RTb.Text)
             f.リーチ型Rb.Checked = True
             押す(f.Text数値クリアBt)
             f.車体全幅Tb.Text = "1090"

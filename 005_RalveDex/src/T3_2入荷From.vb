@@ -14,6 +14,10 @@ Partial Public Class T3_2入荷From
 
     End Sub
 
+    Private Sub スペース計算1入荷_閉じるTb_Click(sender As Object, e As EventArgs) Handles スペース計算1入荷_閉じるTb.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' 数量Rb と対の切替: 入荷量Dgv に数量の行 (アイテム数・バラ数・ケース換算・PL換算) か容積換算 (m3) の行を見せる。
     ''' デザイナーが InitializeComponent の中で Checked を入れた時にも呼ばれ、その時に入荷量Dgv のひな形を作る。

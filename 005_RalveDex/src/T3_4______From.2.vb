@@ -95,7 +95,7 @@ Partial Public Class T3_4出荷スペースFrom
                 .Item(2, i).Value = 搬送機器2
                 If 搬送機器2 = "直積み輸送" Then
                     .Item(5, i).Value = 出荷コンテナ直積数(トラック1, コンテナ型式) * トラック積載率1
-                    .Item(6, i).Value = 出荷コンテナ仮置面積(コンテナ型式)
+                    .Item(6, i).Value = 出荷コンテナ仮置面積(トラック1)
                     .Item(7, i).Value = 0
                     .Item(8, i).Value = .Item(5, i).Value * 容器一合理
                     .Item(9, i).Value = 出荷コンテナ直積時間(トラック1, コンテナ型式) + 10

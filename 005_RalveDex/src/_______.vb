@@ -375,7 +375,7 @@ Public Class 積付通路幅計算From
         ElseIf PDTb.Text < 900 Or PDTb.Text > 2000 Then
             MsgBox("パレット奥行誤記入？")
             Exit Sub
-        ElseIf リーチ型Rb.Checked = True And (RSTb.Text < 300 Or RSTb.Text > 1000) Then
+        ElseIf リーチ型Rb.Checked = True AndAlso (RSTb.Text < 300 Or RSTb.Text > 1000) Then
             MsgBox("リーチストローク誤記入？")
             Exit Sub
         ElseIf FOTb.Text < 100 Or FOTb.Text > 800 Then
@@ -390,11 +390,10 @@ Public Class 積付通路幅計算From
         R1 = R1Tb.Text
         PW = PWTb.Text
         PD = PDTb.Text
-        RS = RSTb.Text
+        RS = Val(RSTb.Text)             'カウンター型はリーチストロークの欄が空なので 0
         FO = FOTb.Text
         C = CTb.Text
-        ' BO is recomputed as TextBox表示 does: RS - FO for the reach type, 0 for the counter types
-        ' (their BOTb is hidden). The box is empty after Text数値クリアBt.
+        'BO は TextBox表示 と同じく、リーチ型は RS - FO、カウンター型は 0 (BOTb は隠れている)。Text数値クリアBt の後は空欄
         If リーチ型Rb.Checked = True Then BOTb.Text = RS - FO Else BOTb.Text = 0
         BO = BOTb.Text
 
