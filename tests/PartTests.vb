@@ -239,6 +239,20 @@ Public Class PartTests
             Assert.True(値(r, 23, 10) > 0)
             Assert.Equal(CStr(Int(値(r, 23, 10) + 0.99999)), f.出荷スペース面積Tb.Text)
             Assert.Equal(CStr(Int(値(r, 16, 10) + 0.99999)), f.出荷バース数Tb.Text)
+            ' 出荷方法3 4Tアルミバン 直積み輸送: 仮置面積はそのトラックの行 (出荷コンテナ直積数 の 出荷仮置面積m2)
+            Assert.Equal(13.27, 値(c, 6, 3), 9)
+
+            ' 全計算を二度、二度目は出荷面積倍率 130 → 400 (見本では 1 m2 未満なので切上げが変わるまで): 出荷スペースから後のタブが新しい値になる
+            押す(f.全計算開始Tb)
+            Dim 一度目 = 値(r, 23, 10)
+            Dim 一度目の集計 = 値(f.スペース面積集計Dgv, 1, 15)
+            Dim 一度目の敷地 = CDbl(f.敷地面積Tb.Text)
+            f.出荷面積倍率Tb.Text = "400"
+            押す(f.全計算開始Tb)
+            Assert.Equal(一度目 * 400 / 130, 値(r, 23, 10), 9)
+            Assert.Equal(CStr(Int(値(r, 23, 10) + 0.99999)), f.出荷スペース面積Tb.Text)
+            Assert.True(値(f.スペース面積集計Dgv, 1, 15) > 一度目の集計)
+            Assert.True(CDbl(f.敷地面積Tb.Text) > 一度目の敷地)
         End Using
         Assert.Empty(メッセージ)
     End Sub

@@ -135,8 +135,7 @@ Partial Public Class 配送センター規模計算_改5From
         With 出荷コンテナ直積数Dgv
             '種まきデータ列集計
             For i = 1 To 11
-                ' This matches 型式 against column 0 of the same grid the vehicle lookups use and
-                ' reads column 7.
+                '型式 は車種名: 直積数と同じく列 0 の車種で引き、列 7 (出荷仮置面積m2) を読む
                 If 型式 = .Item(0, i).Value Then
                     '正常な結果の場合
                     輸送機器結果 = .Item(7, i).Value

@@ -221,6 +221,8 @@ Module Tera計算K4
 
 
         'dgvへデータを設定する
+        'Mono は AllCells のまま結び直すと、セルの無い列の幅を測って例外を出す (Windows は出さない)。下で設定し直す
+        dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         dgv.DataSource = myDataTable1
 
         '----------dgv設定-----From-----------

@@ -534,7 +534,7 @@ Partial Public Class 配送センター規模計算_改5From : Inherits System.W
                 If 輸送機器 = "直積み輸送" Then
 
                     .Item(5, i).Value = 出荷コンテナ直積数(トラック車種) * トラック積載率
-                    .Item(6, i).Value = 出荷コンテナ仮置面積(出荷コンテナサイズ)
+                    .Item(6, i).Value = 出荷コンテナ仮置面積(トラック車種)
                     .Item(8, i).Value = .Item(5, i).Value * コンテナ形状
                     .Item(9, i).Value = 出荷コンテナ直積時間(トラック車種) + 10
                 End If

@@ -334,7 +334,8 @@ Partial Public Class 配送センター規模計算_改5From
         ' the radio choice changes.
         If Me.出荷梱包計算データDgv.Rows.Count < 1 Then
         Else
-            Me.出荷梱包計算データDgv.DataSource = ""
+            'Mono は "" を結べない型として例外を出す (Windows は結びを外す)
+            Me.出荷梱包計算データDgv.DataSource = Nothing
         End If
 
         If Me.出荷梱包計算データDgv.Columns.Count > 0 Then
