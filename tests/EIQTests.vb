@@ -121,6 +121,9 @@ Public Class EIQTests
             f.条件抽出_アイテム区分Dgv(0, 0).Value = False
             f.抽出_バラRb.Checked = True
             押す(f.条件抽出_計算開始Bt)
+            ' E・I の計は T810 の各ランクの和 (先頭のランクの行も足す)
+            Assert.Equal(表読込("SELECT * FROM T810_ケース条件抽出出荷先集計2").Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r(1))), CDbl(f.抽出E_計Tb.Text))
+            Assert.Equal(表読込("SELECT * FROM T810_ケース条件抽出アイテム集計2").Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r(1))), CDbl(f.抽出I_計Tb.Text))
             Assert.Equal("N", 表読込("SELECT アイテム抽出 FROM T710_条件抽出アイテム区分マスター WHERE アイテム区分 = '日用品'").Rows(0)(0))
             Assert.Equal("40", 表読込("SELECT Iエンド FROM T710_条件抽出EI順位マスター").Rows(0)(0))
             Assert.Equal("ケース出荷のバラ換算", f.抽出EIQマトリクス表_出荷区分Tb.Text)
@@ -145,6 +148,16 @@ Public Class EIQTests
             Assert.Equal(表読込("SELECT Count(*) FROM T800_条件抽出_EIQ加工データ").Rows(0)(0), 表読込("SELECT Count(*) FROM T機器設備").Rows(0)(0))
             押す(f.T機器設備集計Bt)
             Assert.True(f.T機器設備集計Dgv.RowCount > 0)
+            ' ケース＋バラ は設備の対ごとにケースの行とバラの行を合わせる
+            Dim 行数の和 = Function() f.T機器設備集計Dgv.Rows.Cast(Of DataGridViewRow).Sum(Function(r) CDbl(r.Cells("行数").Value))
+            Dim ケース = 行数の和()
+            f.バラRb.Checked = True
+            押す(f.T機器設備集計Bt)
+            Dim バラ = 行数の和()
+            f.ケースバラRb.Checked = True
+            押す(f.T機器設備集計Bt)
+            Assert.Equal(ケース + バラ, 行数の和())
+            Assert.Empty(メッセージ)
 
             f.EIQTc.SelectedTab = f.EIQデータ確認Tp
             f.RadioButton3.Checked = True

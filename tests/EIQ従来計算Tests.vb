@@ -26,6 +26,7 @@ Public Class EIQ従来計算Tests
                 Assert.Equal("合計", .Item(0, .RowCount - 1).Value)
                 Assert.Equal(477.0, CDbl(.Item(3, .RowCount - 1).Value))
                 Assert.Equal(60.0, CDbl(.Item(1, .RowCount - 1).Value))
+                Assert.True(.Columns(3).Width > 20)            ' 値を入れた後の列幅 (Mono)
             End With
             Assert.Equal("15", f.全発送先数Tb.Text)
             Assert.Equal("40", f.全アイテム数Tb.Text)
@@ -62,8 +63,13 @@ Public Class EIQ従来計算Tests
                 Assert.Equal(40, .RowCount)
                 Assert.Equal("P1027", .Item(0, 0).Value)
                 Assert.Equal(477L, CLng(.Item(2, 39).Value))
+                ' 40 番目のアイテムの行数を 300 にして描き直すと、原点から 40 画素目にその棒が立つ
+                .Item(1, 39).Value = 300
             End With
-            Assert.NotNull(f.ABCパレートPb.Image)
+            f.ABCパレート図作成()
+            Dim 図 As Bitmap = f.ABCパレートPb.Image
+            Dim x = CInt(Int(図.Width * 0.1)) + 40, y0 = CInt(Int(図.Height * 0.9))
+            Assert.Contains(Color.Black.ToArgb(), Enumerable.Range(y0 - 100, 90).Select(Function(y) 図.GetPixel(x, y).ToArgb()))
         End Using
     End Sub
 

@@ -40,7 +40,7 @@ Partial Public Class Tera計算参考_EIQFrom
             For COL = 0 To 列数 - 1
                 .Columns(COL).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 For ROW = 0 To 行数 - 1
-                    If ROW < 1 Or COL < 1 Then
+                    If COL < 1 Then
                         .Item(COL, ROW + 1).Value = 作業Dgv.Item(COL, ROW).Value
                     Else
                         .Item(COL, ROW + 1).Value = 作業Dgv.Item(COL, ROW).Value * 1

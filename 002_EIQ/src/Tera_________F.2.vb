@@ -159,7 +159,7 @@ Partial Public Class Tera計算参考_従来計算F
                 Next
 
                 'ABCランク区分の大きい順20で設定する　このままに対応
-                Dim RowMax As Integer = .RowCount - 2      'データ行の最終行(0始まり)
+                Dim RowMax As Integer = .RowCount - 1      'データ行の最終行(0始まり)
                 ' This sets how many rows are skipped per plotted pixel. Example: RowMax 1000 with
                 ' ZahyouX 400 gives 1000 / 400 * 1.2 = 3, so every third row is drawn.
                 Dim XDiv As Integer = Int((RowMax / ZahyouX) * 1.2)       'X軸区分138/167=0.826より

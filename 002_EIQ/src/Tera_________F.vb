@@ -124,6 +124,8 @@ Partial Public Class Tera計算参考_従来計算F
 
             End If
 
+            'Mono は値を入れても AllCells の列幅を合わせ直さないので、入れ終えてから合わせる (Windows は値が変わる度に合わせる)
+            .AutoResizeColumns()
         End With
         MyTable = "T130_全出荷集計"
         MySQL = "SELECT T130_全出荷集計.出荷先数, T130_全出荷集計.[アイテム数] FROM T130_全出荷集計"
@@ -200,6 +202,8 @@ Partial Public Class Tera計算参考_従来計算F
             MyCol = 2 : MyRow = 5 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(2, 0).Value
             MyCol = 3 : MyRow = 5 : .Item(MyCol, MyRow).Value = 作業Dgv.Item(2, 作業Dgv.RowCount - 2).Value
 
+            'Mono: 全データ集計 と同じく、入れ終えてから列幅を合わせる
+            .AutoResizeColumns()
         End With
 
         GC.Collect() : GC.WaitForPendingFinalizers()
@@ -464,6 +468,8 @@ Partial Public Class Tera計算参考_従来計算F
 
             End If
 
+            'Mono: 全データ集計 と同じく、入れ終えてから列幅を合わせる
+            .AutoResizeColumns()
         End With
 
         GC.Collect() : GC.WaitForPendingFinalizers()
