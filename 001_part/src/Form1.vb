@@ -653,7 +653,7 @@ Partial Public Class 配送センター規模計算_改5From
         Return 結果
 
     End Function
-    Private Function 空輸送機面積(ByVal 機器名 As String) As Integer
+    Private Function 空輸送機面積(ByVal 機器名 As String) As Double
         Dim i As Integer
         Dim 結果 As Double
 
@@ -669,8 +669,7 @@ Partial Public Class 配送センター規模計算_改5From
             Next
 
         End With
-        ' The area is returned as Integer, so it comes back as a whole number with halves rounded
-        ' to even.
+        ' The area is returned as Double, so fractional areas are kept.
         Return 結果
 
     End Function
