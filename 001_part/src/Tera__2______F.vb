@@ -160,7 +160,7 @@ Public Class Tera計算2用データ作成F
 
         出荷単位 = 出荷単位ConB.Text
         ' Only these three texts map to tables. The combo box also accepts typed text, and
-        ' anything else reaches Stop.
+        ' anything else raises an error before any query is built.
         If 出荷単位 = "ケースバラ出荷" Then
             EIQ_T = "TA10_ケースバラデータEIQ"
             EQ_T = "TA10_ケースバラデータEQ"
@@ -174,7 +174,7 @@ Public Class Tera計算2用データ作成F
             EQ_T = "TA30_バラデータEQ"
             IQ_T = "TA30_バラデータIQ"
         Else
-            Stop
+            Throw New ArgumentException("出荷単位: " & 出荷単位)
         End If
 
         表示単位 = 表示単位ConB.Text
