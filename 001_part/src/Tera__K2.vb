@@ -123,7 +123,7 @@ Partial Public Class 配送センター規模計算_改5From
             ' total of 10,000 shows 2.5.
             For Tera計算k1.j = 1 To .ColumnCount - 1
                 比率 = CDbl(出荷データ_全出荷集計1Dgv.Item(Tera計算k1.j, 0).Value)
-                For Tera計算k1.i = 0 To .RowCount - 1
+                For Tera計算k1.i = 0 To .RowCount - 2
                     .Item(Tera計算k1.j, Tera計算k1.i).Value = (.Item(Tera計算k1.j, Tera計算k1.i).Value / 比率) * 100
                 Next
             Next
