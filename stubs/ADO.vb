@@ -86,7 +86,8 @@ Namespace ADOX
 
         Public Property ActiveConnection As Object
             Get
-                Return 接続文字列
+                ' 本物と同じく接続文字列を持つ Connection を返す (Close できる)
+                Return New ADODB.Connection With {.ConnectionString = 接続文字列}
             End Get
             Set(value As Object)
                 If TypeOf value Is ADODB.Connection Then

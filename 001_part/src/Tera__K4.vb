@@ -355,13 +355,16 @@ Module Tera計算K4
         myConnection1.Open()
 
         '実行結果は先頭行に取得できた先頭列の値を返す 
+        Try
         Dim kekka As Object
         ' The scalar result is discarded, so this is used only for statements that are run for
         ' their effect.
         kekka = myCommand.ExecuteScalar()
 
         'データベース接続を閉じる 
+        Finally
         myConnection1.Close()
+        End Try
 
 
     End Sub
@@ -474,6 +477,7 @@ Module Tera計算K4
         cn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" &
                                   "Data Source=" & MyDB & ";"
         cn.Open()
+        Try
 
         'ADOXのCatalogオブジェクトの作成
         Dim cat As New ADOX.Catalog
@@ -486,8 +490,8 @@ Module Tera計算K4
         len = Query名.Length
 
         ' A "*" at position 2 or later cuts the name into a prefix. A leading "*" is kept and
-        ' matched literally. Without "*", Left(name, len) still matches any view whose name begins
-        ' with the given text.
+        ' matched literally. Without "*", only the view with exactly that name matches.
+        Dim 前方一致 As Boolean = InStr(Query名, "*") >= 2
         If InStr(Query名, "*") >= 2 Then
             len = InStr(Query名, "*") - 1
             Query名 = Left(Query名, len)
@@ -496,7 +500,7 @@ Module Tera計算K4
         'ビューを取得
         Dim t As ADOX.View
         For Each t In objCat.Views
-            If Left(t.Name, len) = Query名 Then
+            If (前方一致 AndAlso Left(t.Name, len) = Query名) OrElse t.Name = Query名 Then
                 intQuerycnt = intQuerycnt + 1
                 strQueryArr(intQuerycnt) = t.Name
             End If
@@ -510,16 +514,17 @@ Module Tera計算K4
         Next
 
         objCat = Nothing
+        Finally
         cn.Close()
+        End Try
 
     End Sub
     Public Sub DEL_table(Table名 As String)
 
         Dim cat As New ADOX.Catalog
         Dim F As String
-        ' Substring(0, 2) throws for a name shorter than 2 characters. The block applies only to
-        ' the "MS" and "ms" prefixes, not to mixed case.
-        F = Table名.Substring(0, 2)
+        ' The block applies only to the "MS" and "ms" prefixes, not to mixed case.
+        F = Left(Table名, 2)
         If F = "MS" Or F = "ms" Then
             MsgBox("システムテーブルは削除不可")
             Exit Sub
@@ -536,8 +541,9 @@ Module Tera計算K4
         j = 0
         len = Table名.Length
 
-        ' The prefix rules are the same as in DEL_Query. A name without "*" also matches every
-        ' table that starts with it.
+        ' The prefix rules are the same as in DEL_Query. A name without "*" matches only the
+        ' table with exactly that name.
+        Dim 前方一致 As Boolean = InStr(Table名, "*") >= 2
         If InStr(Table名, "*") >= 2 Then
             len = InStr(Table名, "*") - 1
             Table名 = Left(Table名, len)
@@ -546,9 +552,10 @@ Module Tera計算K4
         cat.let_ActiveConnection("Provider=Microsoft.ACE.OLEDB.12.0;" &
                                   "Data Source=" & MyDB & ";")
 
+        Try
         'テーブルを取得
         For j = 0 To cat.Tables.Count - 1
-            If Left(cat.Tables(j).Name, len) = Table名 Then
+            If (前方一致 AndAlso Left(cat.Tables(j).Name, len) = Table名) OrElse cat.Tables(j).Name = Table名 Then
                 intTablecnt = intTablecnt + 1
                 strTableArr(intTablecnt) = cat.Tables(j).Name
             End If
@@ -564,6 +571,9 @@ Module Tera計算K4
             cat.Tables.Delete(strTableArr(j))
         Next
 
+        Finally
+        CType(cat.ActiveConnection, ADODB.Connection).Close()
+        End Try
         cat = Nothing
 
     End Sub
