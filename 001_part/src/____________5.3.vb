@@ -242,7 +242,7 @@ Partial Public Class 配送センター規模計算_改5From
                     .Columns(j).DefaultCellStyle = DgvN1
                 Else
                     .Columns(j).Width = 90
-                    .Columns(j).DefaultCellStyle = DgvN1
+                    .Columns(j).DefaultCellStyle = If(j = 2, DgvN2, DgvN1)
                 End If
             Next
 
@@ -263,6 +263,8 @@ Partial Public Class 配送センター規模計算_改5From
             .Item(0, 4).Value = "ケース出荷＋バラ出荷/日"
             .Item(1, 0).Value = "出荷梱包数量"
             .Item(2, 0).Value = "出荷梱包容積"
+            .Item(1, 1).Value = 0
+            .Item(2, 1).Value = 0
 
             '出荷梱包計算集計×（ケースデータ）で集計
             Dim 出荷日 As Object = 出荷梱包計算集計Dgv.Item(0, 0).Value : R = TA20_ケースデータIQDgv.RowCount - 2
