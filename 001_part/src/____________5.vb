@@ -214,7 +214,7 @@ Partial Public Class 配送センター規模計算_改5From
 
         設定在庫Gb.Text = "設定在庫 (計算対象出荷日)：" & 出荷日
 
-        Dim 開始行 As Integer
+        Dim 開始行 As Integer = -1
         Dim 在庫関連Dgv As DataGridView
         Dim 設定在庫Dgv As DataGridView
 
@@ -239,14 +239,19 @@ Partial Public Class 配送センター規模計算_改5From
         '出荷情報から該当日の行番号取得
         Dim i As Integer
 
-        ' 開始行 is the first row carrying the date. If no row matches, it stays 0 and the check
-        ' below breaks into the debugger.
+        ' 開始行 is the first row carrying the date. If no row matches, it stays -1 and the grid
+        ' is left empty.
         For i = 0 To 在庫関連Dgv.RowCount - 1
             If 出荷日 = 在庫関連Dgv.Item(0, i).Value Then
                 開始行 = i
                 Exit For
             End If
         Next
+        If 開始行 < 0 Then
+            設定在庫Dgv.Rows.Clear()
+            設定在庫Dgv.Columns.Clear()
+            Exit Sub
+        End If
 
         Dim 設定在庫 As Double = 0
         Dim 安定運用時在庫 As Double = 0
