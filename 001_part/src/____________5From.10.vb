@@ -137,15 +137,18 @@ Partial Public Class 配送センター規模計算_改5From
             Sc = Sc + 1 : .Item(0, Sc).Value = "PL自動倉庫"
 
             ' The row is chosen by the equipment name, which must match one of the five labels
-            ' exactly. Rc is not reset for each column.
+            ' exactly. Rc is reset for each column, and a column with no match is skipped.
             For Cc = 1 To 5
+                Rc = 0
                 If .Item(Cc, 1).Value = "固定PL棚" Then Rc = 10
                 If .Item(Cc, 1).Value = "PL電動棚1" Then Rc = 11
                 If .Item(Cc, 1).Value = "PL電動棚2" Then Rc = 12
                 If .Item(Cc, 1).Value = "プッシュバック棚" Then Rc = 13
                 If .Item(Cc, 1).Value = "PL自動倉庫" Then Rc = 14
-                .Item(Cc, Rc).Value = .Item(Cc, 2).Value           '設備割付マトリクス_アイテム
-                .Item(Cc, Rc + 7).Value = .Item(Cc, 7).Value       '設備割付マトリクス_PL数
+                If Rc > 0 Then
+                    .Item(Cc, Rc).Value = .Item(Cc, 2).Value           '設備割付マトリクス_アイテム
+                    .Item(Cc, Rc + 7).Value = .Item(Cc, 7).Value       '設備割付マトリクス_PL数
+                End If
             Next
             ' Column 6 starts empty, and the late-bound addition treats the empty cell as zero.
             ' Any failure on one cell is swallowed, so that cell is simply left out of the total.
@@ -276,9 +279,10 @@ Partial Public Class 配送センター規模計算_改5From
             Next Cc
 
             ' Reads the column-6 totals of the 固定PL棚 rows (10 = items, 17 = pallets), so
-            ' 保管設備と保管量計算 must run first. CInt rounds to even and turns an empty cell into 0.
+            ' 保管設備と保管量計算 must run first. The item count goes through CInt, which rounds to
+            ' even; the pallet total keeps its fraction. An empty cell becomes 0.
             Dim FIx_I_PL数 As Integer = CInt(出荷ランクと保管設備割当Dgv.Item(6, 10).Value)
-            Dim Fix_Total_PL数 As Integer = CInt(出荷ランクと保管設備割当Dgv.Item(6, 17).Value)
+            Dim Fix_Total_PL数 As Double = CDbl(出荷ランクと保管設備割当Dgv.Item(6, 17).Value)
             ' Non-numeric text in the level count makes CInt throw. The formulas below assume at
             ' least 1 level.
             Dim D_Rank_Cont As Integer = CInt(固定PL棚段数Tb.Text)
@@ -287,7 +291,7 @@ Partial Public Class 配送センター規模計算_改5From
             固定PL棚スペース保管量Tb.Text = 0
 
             ' When nothing is assigned here, the result boxes stay 0 and the grid stays blank.
-            If Fix_Total_PL数 < 1 Then Exit Sub  '品種数ゼロ
+            If Fix_Total_PL数 <= 0 Then Exit Sub  '品種数ゼロ
 
             'パレットラック(PL棚)仕様
             Dim Col_Q As Double = 2.0      '列PL数=2PL
@@ -432,14 +436,14 @@ Partial Public Class 配送センター規模計算_改5From
             ' Uses rows 11 and 18, the PL電動棚1 rows of the allocation matrix. Those rows must be
             ' filled first.
             Dim FIx_I_PL数 As Integer = CInt(出荷ランクと保管設備割当Dgv.Item(6, 11).Value)
-            Dim Fix_Total_PL数 As Integer = CInt(出荷ランクと保管設備割当Dgv.Item(6, 18).Value)
+            Dim Fix_Total_PL数 As Double = CDbl(出荷ランクと保管設備割当Dgv.Item(6, 18).Value)
             ' Going through CDbl accepts decimal text. CInt then rounds it to even.
             Dim D_Rank_Cont As Integer = CInt(CDbl(PL電動棚1段数Tb.Text))
 
             PL電動棚1スペース面積Tb.Text = 0
             PL電動棚1スペース保管量Tb.Text = 0
 
-            If Fix_Total_PL数 < 1 Then Exit Sub  '品種数ゼロ
+            If Fix_Total_PL数 <= 0 Then Exit Sub  '品種数ゼロ
 
             'パレットラック(PL棚)仕様
             Dim Col_Q As Double = 4.0      '列PL数=4PL
