@@ -156,14 +156,14 @@ Public Class PartP5Tests
             f.バース縦横２面Rb.Checked = True
             f.F2Rb.Checked = True
             押す(f.敷地計算Bt)
-            ' 28 番 (別棟有り 2 階 組込 2 面): 母屋 43.4 × 25、合計投影 1091
-            Assert.Equal("1091", f.建屋合計投影面積Tb.Text)
+            ' 28 番 (別棟有り 2 階 組込 2 面): 母屋 42.8 × 26、合計投影 1118
+            Assert.Equal("1118", f.建屋合計投影面積Tb.Text)
             Assert.Equal("54", f.敷地横全寸Tb.Text)
-            Assert.Equal("33", f.敷地縦全寸Tb.Text)
+            Assert.Equal("34", f.敷地縦全寸Tb.Text)
             Assert.Equal("1.2", f.PL自動倉庫wTb.Text)
-            Assert.Equal(3.9, CDbl(f.通路XTb.Text), 6)      ' 54 - (43.4 + 4 + 1 + 別棟 1.2 + x4 0.5)
+            Assert.Equal(4.5, CDbl(f.通路XTb.Text), 6)      ' 54 - (42.8 + 4 + 1 + 別棟 1.2 + x4 0.5)
             Assert.Equal("3", f.通路YTb.Text)
-            Assert.Equal(10.9, CDbl(f.組込バースXTb.Text), 6)
+            Assert.Equal(11.5, CDbl(f.組込バースXTb.Text), 6)
             Assert.Equal("10", f.組込バースYTb.Text)
 
             f.別棟無Rb.Checked = True
@@ -171,9 +171,9 @@ Public Class PartP5Tests
             f.バース1面Rb.Checked = True
             f.F5Rb.Checked = True
             押す(f.敷地計算Bt)
-            ' 17 番 (別棟無し 5 階 庇 1 面): 延べ 2150、合計投影 531 → 敷地 885
-            Assert.Equal("885", f.敷地面積Tb.Text)
-            Assert.Equal("243", f.容積率Tb.Text)
+            ' 17 番 (別棟無し 5 階 庇 1 面): 延べ 2285、合計投影 558 → 敷地 930
+            Assert.Equal("930", f.敷地面積Tb.Text)
+            Assert.Equal("246", f.容積率Tb.Text)
             Assert.Equal("0", f.組込バースXTb.Text)
         End Using
     End Sub

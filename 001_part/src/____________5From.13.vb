@@ -93,6 +93,7 @@ Partial Public Class 配送センター規模計算_改5From
             "ALTER Table T600_建屋40パターン Add 庇投影加算面積 float",
             "ALTER Table T600_建屋40パターン Add 母屋と庇投影面積計 float",
             "ALTER Table T600_建屋40パターン Add 別棟建屋床面積 float",
+            "ALTER Table T600_建屋40パターン Add 別棟投影面積 float",
             "ALTER Table T600_建屋40パターン Add 別棟仮想階数 float",
             "ALTER Table T600_建屋40パターン Add 別棟仮想床面積 float",
             "ALTER Table T600_建屋40パターン Add 別棟横寸法 float",
@@ -311,7 +312,7 @@ Partial Public Class 配送センター規模計算_改5From
         Dim 拾い幅1 As Double = CDbl(非常階段幅Tb.Text)
         Dim 拾い幅2 As Double = 0.2
 
-        Dim 幅 As Double = CDbl(非常階段幅Tb.Text) * 0.2 + 拾い幅2 + 0.2
+        Dim 幅 As Double = CDbl(非常階段幅Tb.Text) * 2 + 拾い幅2 + 0.2
         Dim 非常階段面積計算 As Double = 幅 * 非常階段奥行
 
         ' Int(x / 1500 + 0.999) counts 1500 m² blocks, rounding up only when the excess is over
