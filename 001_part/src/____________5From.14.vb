@@ -289,7 +289,9 @@ Partial Public Class 配送センター規模計算_改5From
 
             ' The path is relative to the current directory. FromFile throws if the file is
             ' missing and keeps the file locked while the image is in use.
+            Dim 旧図 As Image = .BackgroundImage
             .BackgroundImage = Image.FromFile(図名 & ".jpg")
+            If 旧図 IsNot Nothing Then 旧図.Dispose()
 
         End With
         説明1From.Show()
@@ -396,14 +398,9 @@ Partial Public Class 配送センター規模計算_改5From
     ''' <remarks></remarks>
     Private Sub DEL_table(ByVal Table名 As String)
         Dim cat As New ADOX.Catalog
-        ' Table名 must be at least two characters long. Names starting with "MS", as Access system
-        ' tables do, are refused.
+        ' Table名 must be at least two characters long. A name whose prefix, once cut at "*", could
+        ' begin with "MS" in any case, as Access system tables do, is refused.
         Dim s As String = Table名.Substring(0, 2) 'システムテーブルかどうかの判定目的
-
-        If s = "MS" Then
-            MsgBox("システムテーブルは削除不可")
-            Exit Sub
-        End If
 
         Dim GetTbls(50) As String
         Dim cnt As Integer = 0
@@ -413,17 +410,25 @@ Partial Public Class 配送センター規模計算_改5From
         ' A "*" from the second character on cuts the name to the prefix before it, so "T_A*"
         ' matches by "T_A" and any text after "*" is ignored. A "*" in first position is kept
         ' literally.
+        Dim 前方一致 As Boolean = InStr(Table名, "*") >= 2
         If InStr(Table名, "*") >= 2 Then
             l = InStr(Table名, "*") - 1
             Table名 = Strings.Left(Table名, l)
         End If
 
+        s = Strings.Left(Table名, 2)
+        If "MS".StartsWith(s, StringComparison.OrdinalIgnoreCase) Then
+            MsgBox("システムテーブルは削除不可")
+            Exit Sub
+        End If
+
         cat.let_ActiveConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & MyDB & ";")
+        Try
 
 
         For i = 0 To cat.Tables.Count - 1
-            ' Without "*" the whole name still acts as a prefix, so "T1" also matches "T10".
-            If Strings.Left(cat.Tables(i).Name, l) = Table名 Then
+            ' Without "*" only the table with exactly that name matches, so "T1" does not match "T10".
+            If (前方一致 AndAlso Strings.Left(cat.Tables(i).Name, l) = Table名) OrElse cat.Tables(i).Name = Table名 Then
                 cnt = cnt + 1
                 ' Slots 1 to 50 are used, and a 51st match throws.
                 GetTbls(cnt) = cat.Tables(i).Name
@@ -440,6 +445,9 @@ Partial Public Class 配送センター規模計算_改5From
             ' indexes walked above.
             cat.Tables.Delete(GetTbls(i))
         Next
+        Finally
+            cat.ActiveConnection.Close()
+        End Try
         cat = Nothing
 
     End Sub
@@ -490,10 +498,12 @@ Partial Public Class 配送センター規模計算_改5From
 
         OleDBConnection1.Open()
 
-        ' The result is discarded, so this suits statements run for their effect.
-        Dim result As Object = Com.ExecuteScalar()
-
-        OleDBConnection1.Close()
+        Try
+            ' The result is discarded, so this suits statements run for their effect.
+            Dim result As Object = Com.ExecuteScalar()
+        Finally
+            OleDBConnection1.Close()
+        End Try
 
     End Sub
 
