@@ -350,7 +350,7 @@ Partial Public Class 配送センター規模計算_改5From
 
             '保管アイテム数
             i = 4
-            Dim i_zensuu_Ba As Integer = 0
+            Dim i_zensuu_Ba As Double = 0
             .Item(0, i).Value = "保管アイテム数"
             For j = 1 To 5
                 .Item(j, i).Value = .Item(j, 2).Value - .Item(j, 3).Value
