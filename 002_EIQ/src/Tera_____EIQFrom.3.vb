@@ -70,8 +70,8 @@ Partial Public Class Tera計算参考_EIQFrom 'v0014
         Dim MyArr As Double
         Dim MyDgv As DataGridView
 
-        ' Page window in rank numbers, inclusive at both ends. With 表示数 = 50 and page 2, ranks 50
-        ' through 100 are written.
+        ' Page window in rank numbers, exclusive of Myrank1 and inclusive of Myrank2. With 表示数 = 50
+        ' and page 2, ranks 51 through 100 are written.
         Myrank1 = EIQ表表示数Tb.Text * EIQ表表示ページTb.Text - EIQ表表示数Tb.Text   '開始ページのページ最初番号
         Myrank2 = EIQ表表示数Tb.Text * EIQ表表示ページTb.Text    '開始ページのページ最後の番号
 
@@ -83,10 +83,10 @@ Partial Public Class Tera計算参考_EIQFrom 'v0014
                 E順位 = .Fields("E順位").Value
                 I順位 = .Fields("I順位").Value
 
-                If I順位 >= Myrank1 And I順位 <= Myrank2 Then
+                If I順位 > Myrank1 And I順位 <= Myrank2 Then
                     ' Maps a rank inside the page to a grid column, leaving column 0 for the
-                    ' frozen labels. With 表示数 = 50, rank 57 goes to column 57 Mod 50 + 1 = 8.
-                    I順位 = I順位 Mod Int(EIQ表表示数Tb.Text) + 1
+                    ' frozen labels. With 表示数 = 50 and page 2, rank 57 goes to column 57 - 50 = 7.
+                    I順位 = I順位 - Myrank1
                     If MyKomoku = "PL換算" Or MyKomoku = "容積換算" Then
                         ' PL換算 and 容積換算 keep two decimals (3.456 becomes 3.45). Every other
                         ' measure keeps only its integer part. Int rounds toward negative
@@ -356,7 +356,10 @@ Partial Public Class Tera計算参考_EIQFrom 'v0014
 
         ' The Graphics object is released, but the bitmap stays in use as the picture box image.
         g.Dispose()
+        myfont.Dispose()
+        Dim oldImage As Image = 散布図Pb.Image
         散布図Pb.Image = bmp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub EIQマトリクス_開始Bt_Click(sender As Object, e As EventArgs) Handles EIQマトリクス_開始Bt.Click
