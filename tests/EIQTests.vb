@@ -120,6 +120,12 @@ Public Class EIQTests
             Assert.Equal("日用品", f.条件抽出_アイテム区分Dgv(1, 0).Value)
             f.条件抽出_アイテム区分Dgv(0, 0).Value = False
             f.抽出_バラRb.Checked = True
+            Dim Iエンド As String = f.条件抽出_I順位エンド1Tb.Text
+            f.条件抽出_I順位エンド1Tb.Text = "四十"
+            押す(f.条件抽出_計算開始Bt)
+            Assert.Contains("E順位・I順位には数値を入れてください", メッセージ)
+            f.条件抽出_I順位エンド1Tb.Text = Iエンド
+            メッセージ.Clear()
             押す(f.条件抽出_計算開始Bt)
             ' E・I の計は T810 の各ランクの和 (先頭のランクの行も足す)
             Assert.Equal(表読込("SELECT * FROM T810_ケース条件抽出出荷先集計2").Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r(1))), CDbl(f.抽出E_計Tb.Text))

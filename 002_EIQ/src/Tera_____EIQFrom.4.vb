@@ -486,7 +486,12 @@ Partial Public Class Tera計算参考_EIQFrom
         Dim E順位ED1 As Long
         Dim I順位ST1 As Long
         Dim I順位ED1 As Long
-        ' The text is converted implicitly to Long. Non-numeric text throws InvalidCastException,
+        If Not IsNumeric(条件抽出_E順位スタート1Tb.Text) Or Not IsNumeric(条件抽出_E順位エンド1Tb.Text) Or Not IsNumeric(条件抽出_I順位スタート1Tb.Text) Or Not IsNumeric(条件抽出_I順位エンド1Tb.Text) Then
+            MsgBox("E順位・I順位には数値を入れてください")
+            条件抽出Chk = "N"
+            Exit Function
+        End If
+        ' The text is converted implicitly to Long. Non-numeric text is rejected above,
         ' and a fraction is rounded, so "2.5" becomes 2.
         E順位ST1 = 条件抽出_E順位スタート1Tb.Text
         E順位ED1 = 条件抽出_E順位エンド1Tb.Text
@@ -530,6 +535,7 @@ Partial Public Class Tera計算参考_EIQFrom
         Dim cmdW As OleDbCommand = cnW.CreateCommand()
         cnW.Open()
 
+        Try
         With MyDgv
             For iR = 0 To .RowCount - 1
                 Col1_MyKbn = .Item(1, iR).Value
@@ -548,9 +554,10 @@ Partial Public Class Tera計算参考_EIQFrom
             Next
         End With
 
-
+        Finally
         cnW.Close()
         cnW.Dispose()
+        End Try
     End Sub
     Public Sub T710_条件抽出EI順位マスター書込()
 
@@ -602,13 +609,17 @@ Partial Public Class Tera計算参考_EIQFrom
     Public Sub Access条件抽出_EIQ加工データ作成()
 
         Dim objAccess = CreateObject("Access.Application")
-        objAccess.OpenCurrentDatabase(MyDB)
-        objAccess.Visible = False
+        Try
+            objAccess.OpenCurrentDatabase(MyDB)
+            objAccess.Visible = False
 
-        進行状況Tb.BackColor = SystemColors.Window
-        ' Run returns only after the macro finishes, so the progress box turns green once the
-        ' extracted data is built.
-        objAccess.Run("出荷データから条件抽出")
+            進行状況Tb.BackColor = SystemColors.Window
+            ' Run returns only after the macro finishes, so the progress box turns green once the
+            ' extracted data is built.
+            objAccess.Run("出荷データから条件抽出")
+        Finally
+            objAccess.Quit()
+        End Try
         進行状況Tb.BackColor = Color.PaleGreen
     End Sub
 
