@@ -331,7 +331,7 @@ Partial Public Class Tera計算参考_EIQFrom
         電動棚2Tb.BackColor = Color.PaleGreen
         PL固定棚1Tb.BackColor = Color.Cyan
         仕分機Tb.BackColor = Color.Plum
-        ケース自動倉庫2Tb.BackColor = Color.Yellow
+        ケース自動倉庫1Tb.BackColor = Color.Yellow
 
     End Sub
 
