@@ -243,8 +243,10 @@ Partial Public Class Tera計算参考_EIQFrom
             .ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Tera計算参考K1.MyDB & ""
         }
         ' BeginTransaction needs an open connection, so the connection is opened before it.
+        Dim Tra As OleDbTransaction = Nothing
+        Try
         conn.Open()
-        Dim Tra As OleDbTransaction = conn.BeginTransaction
+        Tra = conn.BeginTransaction
         com.Connection = conn
         com.Transaction = Tra
 
@@ -279,11 +281,15 @@ Partial Public Class Tera計算参考_EIQFrom
         ' commit still runs.
         com.ExecuteNonQuery()
         Tra.Commit()
-
+        Catch
+            If Tra IsNot Nothing Then Tra.Rollback()
+            Throw
+        Finally
         strSQL1.Clear()
         com.Dispose()
 
         conn.Close()
+        End Try
 
     End Sub
 
@@ -298,6 +304,7 @@ Partial Public Class Tera計算参考_EIQFrom
         Dim cmd As OleDbCommand
         Dim provider As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Tera計算参考K1.MyDB
         conn.ConnectionString = provider
+        Try
         conn.Open()
 
         Dim My_Table As New DataTable
@@ -331,7 +338,9 @@ Partial Public Class Tera計算参考_EIQFrom
         Tera計算参考K1.ABC_BRunk = My_Table.Rows(0).Item("ABC_BRunk").ToString
         Tera計算参考K1.ABC_CRunk = My_Table.Rows(0).Item("ABC_CRunk").ToString
 
+        Finally
         conn.Close()
+        End Try
 
     End Sub
 
@@ -466,17 +475,11 @@ Partial Public Class Tera計算参考_EIQFrom
                     If WKチェック < 0.001 Then
                         .Columns(K).DefaultCellStyle.Format = "n4"
 
-                    End If
-
-                    If WKチェック < 0.01 Then
+                    ElseIf WKチェック < 0.01 Then
                         .Columns(K).DefaultCellStyle.Format = "n3"
-                    End If
-
-                    If WKチェック < 0.1 Then
+                    ElseIf WKチェック < 0.1 Then
                         .Columns(K).DefaultCellStyle.Format = "n2"
-                    End If
-
-                    If WKチェック < 1 Then
+                    ElseIf WKチェック < 1 Then
                         .Columns(K).DefaultCellStyle.Format = "n1"
                     End If
 
@@ -492,6 +495,7 @@ Partial Public Class Tera計算参考_EIQFrom
                 End If
 
 L0:
+            On Error GoTo -1
             Next
 
             .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
@@ -526,27 +530,17 @@ L0:
                     If WKチェック < 0.00001 Then
                         .Columns(K).DefaultCellStyle.Format = "n6"
 
-                    End If
-
-                    If WKチェック < 0.0001 Then
+                    ElseIf WKチェック < 0.0001 Then
                         .Columns(K).DefaultCellStyle.Format = "n5"
 
-                    End If
-
-                    If WKチェック < 0.001 Then
+                    ElseIf WKチェック < 0.001 Then
                         .Columns(K).DefaultCellStyle.Format = "n4"
 
-                    End If
-
-                    If WKチェック < 0.01 Then
+                    ElseIf WKチェック < 0.01 Then
                         .Columns(K).DefaultCellStyle.Format = "n3"
-                    End If
-
-                    If WKチェック < 0.1 Then
+                    ElseIf WKチェック < 0.1 Then
                         .Columns(K).DefaultCellStyle.Format = "n2"
-                    End If
-
-                    If WKチェック < 1 Then
+                    ElseIf WKチェック < 1 Then
                         .Columns(K).DefaultCellStyle.Format = "n1"
                     End If
 
@@ -640,27 +634,17 @@ L0:
                     If WKチェック < 0.00001 Then
                         .Columns(K).DefaultCellStyle.Format = "n6"
 
-                    End If
-
-                    If WKチェック < 0.0001 Then
+                    ElseIf WKチェック < 0.0001 Then
                         .Columns(K).DefaultCellStyle.Format = "n5"
 
-                    End If
-
-                    If WKチェック < 0.001 Then
+                    ElseIf WKチェック < 0.001 Then
                         .Columns(K).DefaultCellStyle.Format = "n4"
 
-                    End If
-
-                    If WKチェック < 0.01 Then
+                    ElseIf WKチェック < 0.01 Then
                         .Columns(K).DefaultCellStyle.Format = "n3"
-                    End If
-
-                    If WKチェック < 0.1 Then
+                    ElseIf WKチェック < 0.1 Then
                         .Columns(K).DefaultCellStyle.Format = "n2"
-                    End If
-
-                    If WKチェック < 1 Then
+                    ElseIf WKチェック < 1 Then
                         .Columns(K).DefaultCellStyle.Format = "n1"
                     End If
 
@@ -674,6 +658,7 @@ L0:
                 End If
 
 L0:
+            On Error GoTo -1
             Next
 
             .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
