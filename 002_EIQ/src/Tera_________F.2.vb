@@ -168,10 +168,11 @@ Partial Public Class Tera計算参考_従来計算F
                 If XDiv < 1 Then XDiv = 1
                 ' Column 2 of the last data row is the grand cumulative total, and YDiv scales it
                 ' to about ZahyouY / 1.1. Example: a total of 230700 with ZahyouY 360 gives YDiv
-                ' 704, so the curve tops out at 327 px. YDiv stays above 0 only while the total is
-                ' at least ZahyouY / 1.1, and the total must fit in Integer.
+                ' 704, so the curve tops out at 327 px. A smaller total keeps YDiv at 1, and the
+                ' total must fit in Integer.
                 Dim MasterNo As Integer = .Item(2, RowMax).Value             'ABCデータDgvの１列aは順番No2列bは行数
                 Dim YDiv As Integer = Int((MasterNo / ZahyouY) * 1.1)
+                If YDiv < 1 Then YDiv = 1
                 Dim KoSu As Integer = Int(.Item(2, 0).Value) * 10
                 ' ZahyouMinusY is negative, so YDiv_Koshu is negative and the bars drawn at 185
                 ' point upward on screen. Example: a first cumulative value of 5000 with ZahyouY
@@ -351,6 +352,8 @@ Partial Public Class Tera計算参考_従来計算F
         ' Run calls a VBA procedure in the database, unlike DoCmd.RunMacro, which runs a macro
         ' object.
         obj.Run("データ読込集計1")
+        obj.CloseCurrentDatabase()
+        obj.Quit()
     End Sub
     Sub Accessマクロ実行(ByVal MyMcro As String)
         '******************************************************************************************
@@ -371,7 +374,7 @@ Partial Public Class Tera計算参考_従来計算F
     Public Sub SQL実行(MyTable As String, MySQL As String)
         Dim cnDB As Object
         cnDB = CreateObject("ADODB.Connection")
-        cnDB.Open = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Tera計算参考K1.MyDB & ";"
+        cnDB.Open("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Tera計算参考K1.MyDB & ";")
         Try                                                                         'すでに存在するテーブルを削除
             ' The DROP fails when the table does not exist yet, and the empty Catch ignores that
             ' so MySQL can recreate MyTable. MyTable is inserted as raw text, so a name with
@@ -379,15 +382,18 @@ Partial Public Class Tera計算参考_従来計算F
             cnDB.Execute("DROP TABLE " & MyTable)
         Catch ex As Exception
         End Try
-        cnDB.Execute(MySQL)
-        cnDB.Close()
+        Try
+            cnDB.Execute(MySQL)
+        Finally
+            cnDB.Close()
+        End Try
     End Sub
     Public Sub Accessクェリー作成(MyTable As String, MySQL As String)
         '******************************************************************************************
         '概要説明:SQL情報から、Dgv作成 及び 加工したテーブルをデータグリットに作成する
 
 
-        作業テーブル名Tb.Text = "test"
+        作業テーブル名Tb.Text = MyTable
 
         Dim dt As New DataTable
         Dim builder As New System.Data.OleDb.OleDbConnectionStringBuilder
