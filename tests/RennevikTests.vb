@@ -155,6 +155,9 @@ Public Class RennevikTests
         Using f As New Rennevik.Rennevik_出荷データ加工F()
             表示(f)
             押す(f.tera推奨設定リセットBt)
+            f.EIQ_A1ランクTb.Text = ""
+            Record.Exception(Sub() 押す(f.EIQデータ加工Bt))
+            Assert.Contains("ランク比率を確認修正ください", メッセージ)
             f.EIQ_A1ランクTb.Text = "60"
             ' 断った後も順位ランク表示が無い T150 を読んで例外になる (コードのまま)
             Record.Exception(Sub() 押す(f.EIQデータ加工Bt))

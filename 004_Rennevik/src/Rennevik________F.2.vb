@@ -244,8 +244,13 @@ Partial Public Class Rennevik_出荷データ加工F
     ''============================================================================
     Private Sub T200作成_EIQデータ加工()
         '基本・標準的指標をの設定
-        Dim 合計 As Integer = Integer.Parse(EIQ_A1ランクTb.Text) + Integer.Parse(EIQ_A2ランクTb.Text) + Integer.Parse(EIQ_BランクTb.Text) + Integer.Parse(EIQ_CランクTb.Text) + Integer.Parse(EIQ_DランクTb.Text)
-        ' Integer.Parse above throws on a blank or non-numeric box before any check is reached.
+        Dim A1値, A2値, B値, C値, D値 As Integer
+        If Not (Integer.TryParse(EIQ_A1ランクTb.Text, A1値) AndAlso Integer.TryParse(EIQ_A2ランクTb.Text, A2値) AndAlso Integer.TryParse(EIQ_BランクTb.Text, B値) AndAlso Integer.TryParse(EIQ_CランクTb.Text, C値) AndAlso Integer.TryParse(EIQ_DランクTb.Text, D値)) Then
+            Call MsgBox("ランク比率を確認修正ください")
+            Exit Sub
+        End If
+        Dim 合計 As Integer = A1値 + A2値 + B値 + C値 + D値
+        ' A blank or non-numeric box shows the share-check message before any total is computed.
         ' The total is shown even when it fails the check below.
         EIQ_ランクTb合計Tb.Text = 合計
 
