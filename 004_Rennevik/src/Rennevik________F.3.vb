@@ -210,7 +210,6 @@ Partial Public Class Rennevik_出荷データ加工F
             Refresh()
         End If
         If T110_区分換算Rb.Checked = True Then
-            Dgv表示(EIQ加工データ確認Dgv, MySQL)
             テーブル名1Tb.Text = "T110_区分換算"
             テーブル名1Tb.BackColor = Color.LightCyan
             MySQL = "Select T110_区分換算.* FROM T110_区分換算;"
