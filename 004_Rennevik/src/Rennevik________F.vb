@@ -386,6 +386,9 @@ Partial Public Class Rennevik_出荷データ加工F
         'デー石鹸データ　：各パーツ改行がある　Xls
 
         app.DoCmd.TransferSpreadsheet(0, 10, TbName, XlsFile, True)
+        app.CloseCurrentDatabase()
+        app.Quit()
+        app = Nothing
 
         出荷データ表示()
 
@@ -400,7 +403,7 @@ Partial Public Class Rennevik_出荷データ加工F
     Public Sub T100_Dataテーブル作成()
         'データ加工1
         '出荷データ（T000_出荷データ)を加工
-        MySQL = "SELECT T000_出荷データ.*, * INTO T100_Data FROM T000_出荷データ;"
+        MySQL = "SELECT T000_出荷データ.* INTO T100_Data FROM T000_出荷データ;"
         ' SELECT INTO creates T100_Data as a copy, so the conversions read T100_Data rather than
         ' the imported table.
         Call SQL実行(MySQL)
