@@ -721,7 +721,7 @@ Public Module T3_UtilitySoft
         ' Passing this check does not guarantee a number: an opposite side longer than the
         ' hypotenuse makes Asin return NaN. Example: hypotenuse 10 and opposite 5 give about
         ' 0.5236 (30 degrees).
-        If 斜辺 <= 0 Or 対辺 <= 0 Then
+        If 斜辺 <= 0 Or 対辺 < 0 Then
             Stop
         End If
         Return Math.Asin((対辺) / (斜辺))  'ラジアン角度計算sin　(sin)
@@ -796,19 +796,22 @@ Public Module T3_UtilitySoft
                     Double.TryParse(.Item(i, 0).Value, DgvData)
                     If DgvData > 0 Then                   '比例尺度（データの値（量）が数値段階化されていて、数値に 1 対 1 対応する固定された基準点となる「原点」が存在するような尺度）
                         .Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
-                        If DgvData < 0.00001 Then .Columns(i).DefaultCellStyle.Format = "n6"
-                        If DgvData < 0.0001 Then .Columns(i).DefaultCellStyle.Format = "n5"
-                        If DgvData < 0.001 Then .Columns(i).DefaultCellStyle.Format = "n4"
-                        If DgvData < 0.01 Then .Columns(i).DefaultCellStyle.Format = "n3"
-                        If DgvData < 0.1 Then .Columns(i).DefaultCellStyle.Format = "n2"
                         If DgvData < 1 Then .Columns(i).DefaultCellStyle.Format = "n1"
+                        If DgvData < 0.1 Then .Columns(i).DefaultCellStyle.Format = "n2"
+                        If DgvData < 0.01 Then .Columns(i).DefaultCellStyle.Format = "n3"
+                        If DgvData < 0.001 Then .Columns(i).DefaultCellStyle.Format = "n4"
+                        If DgvData < 0.0001 Then .Columns(i).DefaultCellStyle.Format = "n5"
+                        If DgvData < 0.00001 Then .Columns(i).DefaultCellStyle.Format = "n6"
                         If DgvData >= 1 Then .Columns(i).DefaultCellStyle.Format = "n0"
                     Else
                         .Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
                     End If
-                    .Rows(i).Height = 20
 NextCol:
+                    On Error GoTo -1
                 Next i                                     'データーグリッドビューの数値を桁数に応じた近似値に設定する
+                For Each DgvRow As DataGridViewRow In .Rows
+                    DgvRow.Height = 20
+                Next
 
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
                 .Columns(0).Frozen = True   'データグリットビュー先頭行をスクロールから固定する
@@ -850,15 +853,16 @@ NextCol:
                         Double.TryParse(.Item(i, 0).Value, DgvData)
                         If DgvData > 0 Then                   '比例尺度（データの値（量）が数値段階化されていて、数値に 1 対 1 対応する固定された基準点となる「原点」が存在するような尺度）
                             .Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
-                            If DgvData < 0.001 Then .Columns(i).DefaultCellStyle.Format = "n4"
-                            If DgvData < 0.01 Then .Columns(i).DefaultCellStyle.Format = "n3"
-                            If DgvData < 0.1 Then .Columns(i).DefaultCellStyle.Format = "n2"
                             If DgvData < 1 Then .Columns(i).DefaultCellStyle.Format = "n1"
+                            If DgvData < 0.1 Then .Columns(i).DefaultCellStyle.Format = "n2"
+                            If DgvData < 0.01 Then .Columns(i).DefaultCellStyle.Format = "n3"
+                            If DgvData < 0.001 Then .Columns(i).DefaultCellStyle.Format = "n4"
                             If DgvData >= 1 Then .Columns(i).DefaultCellStyle.Format = "n0"
                         Else
                             .Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
                         End If
 NextCol:
+                        On Error GoTo -1
                     Next i                                     'データーグリッドビューの数値を桁数に応じた近似値に設定する
 
                     .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells    'データーグリッドビュー桁（コラム）を数値にあわせてセル幅調整
@@ -1062,8 +1066,11 @@ NextCol:
         Dim Myconnect As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & MyDB & ";")
         Dim Mycommand As OleDbCommand = New OleDbCommand() With {.CommandText = MySql, .CommandType = CommandType.Text, .Connection = Myconnect}
         Myconnect.Open()
-        Dim MyRef As Object = Mycommand.ExecuteScalar
-        Myconnect.Close()
+        Try
+            Dim MyRef As Object = Mycommand.ExecuteScalar
+        Finally
+            Myconnect.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Fills a local table that is discarded when the method ends. Any failure after the connection
@@ -1121,7 +1128,7 @@ NextCol:
     End Sub
 
     ''' <summary>
-    ''' Drops every saved query of MyDB whose name matches by prefix, each with its own DROP VIEW
+    ''' Drops every saved query of MyDB whose name matches exactly, or by the prefix before a '*', each with its own DROP VIEW
     ''' outside any transaction. A failure part-way leaves the earlier drops done.
     ''' </summary>
     Public Sub DEL_Query(ByVal Query名 As String) 'ADOX.CatalogでViewクエリーを削除する
@@ -1140,28 +1147,32 @@ NextCol:
         ' A '*' at position 2 or later cuts the name just before it and matches on that prefix. A
         ' leading '*' is kept as a literal character, so it cannot select every view. Example:
         ' "Q1*" compares the first 2 characters of each view name with "Q1".
+        Dim 前方一致 As Boolean = InStr(Query名, "*") >= 2
         If InStr(Query名, "*") >= 2 Then         '最初の文字（１文字目）を指定サゲたものは削除対象としない
             DelLen = InStr(Query名, "*") - 1     '抹消対象テーブルを絞る
             Query名 = Left(Query名, DelLen)
         End If
         For Each myView As ADOX.View In Db1.Views
-            ' Without a '*' the compare length is the full given name, so this still matches every
-            ' view that starts with it: "Q1" also selects "Q10" and "Q1_work".
-            If Left(myView.Name, DelLen) = Query名 Then   'オブジェクトにテーブル　＊＊を含む場合は削除対象とする
+            ' Without a '*' only the view with exactly that name is selected: "Q1" does not select
+            ' "Q10" or "Q1_work".
+            If (前方一致 AndAlso Left(myView.Name, DelLen) = Query名) OrElse myView.Name = Query名 Then   'オブジェクトにテーブル　＊＊を含む場合は削除対象とする
                 cnt += 1
                 ActiveViews(cnt) = myView.Name       'Viewオブジェクト（セーブクエリの）をコレクションに入れる
             End If
         Next
         ' Names are collected first and dropped afterwards, so no DROP runs while the Views
         ' collection is being enumerated.
-        For cnt1 = 1 To cnt                      '配列内のビューを削除
-            cn.Execute("DROP VIEW " & ActiveViews(cnt1))
-        Next cnt1                                   '配列内のビューを削除
-        Db1 = Nothing
-        cn.Close()
+        Try
+            For cnt1 = 1 To cnt                      '配列内のビューを削除
+                cn.Execute("DROP VIEW [" & ActiveViews(cnt1) & "]")
+            Next cnt1                                   '配列内のビューを削除
+        Finally
+            Db1 = Nothing
+            cn.Close()
+        End Try
     End Sub
     ''' <summary>
-    ''' Deletes every catalog table of MyDB whose name starts with the given name, or with the part
+    ''' Deletes the catalog table of MyDB with the given name, or every one that starts with the part
     ''' before a '*' at position 2 or later. Nothing is confirmed first, and tables already deleted
     ''' stay deleted if a later delete fails.
     ''' </summary>
@@ -1180,16 +1191,17 @@ NextCol:
         Dim cnt As Integer = 0    '削除対象TABLE数　又は　着眼数
         Dim cnt1 As Integer = 0   'abLE番号
         Dim DelLen As Integer = Table名.Length     '削除テーブル長さ
+        Dim 前方一致 As Boolean = InStr(Table名, "*") >= 2
         If InStr(Table名, "*") >= 2 Then         '最初の文字（１文字目）を指定サゲたものは削除対象としない
             DelLen = InStr(Table名, "*") - 1     '抹消対象テーブルを絞る
             Table名 = Left(Table名, DelLen)
         End If
 
         cat.ActiveConnection = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + MyDB + ";" '目的データベース接続
+        Try
         For cnt1 = 0 To cat.Tables.Count - 1       '該当するテーブルを数える
-            ' Without a '*' the full given name is the compare length, so "T1" also deletes "T10"
-            ' and "T1_work".
-            If Left(cat.Tables.Item(cnt1).Name, DelLen) = Table名 Then
+            ' Without a '*' only the exact name matches, so "T1" does not delete "T10" or "T1_work".
+            If (前方一致 AndAlso Left(cat.Tables.Item(cnt1).Name, DelLen) = Table名) OrElse cat.Tables.Item(cnt1).Name = Table名 Then
                 cnt += 1
                 ActiveTables(cnt) = cat.Tables.Item(cnt1).Name '削除対象テーブルを集める
             End If
@@ -1200,6 +1212,9 @@ NextCol:
         For cnt1 = 1 To cnt
             cat.Tables.Delete(ActiveTables(cnt1)) '削除対象テーブルを削除
         Next cnt1
+        Finally
+            cat.ActiveConnection.Close()
+        End Try
         cat = Nothing           'ADOX.Catalogオブジェクトは使用すると消費メモリ大きくメモリ不足に陥る仕様
     End Sub
 
