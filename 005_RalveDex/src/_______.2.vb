@@ -133,7 +133,9 @@ Partial Public Class トラック軌道計算From
 
         車体Pb.Image = Nothing
         車体Pb.BackgroundImageLayout = ImageLayout.Zoom
+        Dim oldImage As Image = 車体Pb.BackgroundImage
         車体Pb.BackgroundImage = Image.FromFile(PhotoPath)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 
