@@ -866,7 +866,7 @@ Partial Class 積付通路幅計算From
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightCyan
-        Me.ClientSize = New System.Drawing.Size(1034, 653)
+        Me.ClientSize = New System.Drawing.Size(1034, 860)
         Me.Controls.Add(Me.使用期限L)
         Me.Controls.Add(Me.著作権L)
         Me.Controls.Add(Me.リーチ閉じるBt)
