@@ -104,6 +104,12 @@ Partial Public Class バラ出荷コンテナ計算F
                 If i = 2 Then K1_E_BTb.Text = 作業Dgv(2, 2).Value
                 If i = 3 Then K1_E_CTb.Text = 作業Dgv(2, 3).Value
                 If i = 4 Then K1_E_DTb.Text = 作業Dgv(2, 4).Value
+            Else
+                If i = 0 Then K1_E_A1Tb.Text = "0"
+                If i = 1 Then K1_E_A2Tb.Text = "0"
+                If i = 2 Then K1_E_BTb.Text = "0"
+                If i = 3 Then K1_E_CTb.Text = "0"
+                If i = 4 Then K1_E_DTb.Text = "0"
             End If
         Next
         Me.K1_E_計Tb.Text = 計
