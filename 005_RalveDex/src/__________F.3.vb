@@ -74,9 +74,9 @@ Partial Public Class バラ出荷コンテナ計算F
                     If y < 1 Or x < 1 Then
                         .Item(x, y + 1).Value = 作業Dgv.Item(x, y).Value
                     Else
-                        ' CDbl throws if a summed cell is empty or not numeric.
+                        ' Null cells are skipped; CDbl throws if a summed cell is not numeric.
                         .Item(x, y + 1).Value = 作業Dgv.Item(x, y).Value
-                        縦入力値 += CDbl(作業Dgv(x, y).Value)
+                        If Not IsDBNull(作業Dgv(x, y).Value) Then 縦入力値 += CDbl(作業Dgv(x, y).Value)
                     End If
                 Next
 
