@@ -552,6 +552,7 @@ Partial Public Class Tera計算参考_EIQFrom
         table = "Tバラ出荷出荷設備"
         tablePATH = Dat保存Path + "\SoftData\バラ出荷出荷設備.xlsx"
         oracc.DoCmd.TransferSpreadsheet(0, 10, table, tablePATH, True)
+        oracc.Quit()
 
 
     End Sub

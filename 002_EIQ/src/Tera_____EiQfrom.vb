@@ -209,6 +209,7 @@ Partial Public Class Tera計算参考_EIQFrom
             .Run("出荷単位別出荷集計")   '   マクロ実行
             進行状況Tb.Text = "出荷単位別出荷集計"
             進行状況Tb.BackColor = Color.PaleGreen
+            .Quit()
         End With
     End Sub
     Sub EIQデータ作成2()
@@ -250,6 +251,7 @@ Partial Public Class Tera計算参考_EIQFrom
             進行状況Tb.Text = "条件抽出データ作成"
             進行状況Tb.Text = "EIQ分析計算 完了"
             進行状況Tb.BackColor = Color.PaleGreen
+            .Quit()
         End With
     End Sub
 
