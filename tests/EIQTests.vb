@@ -30,6 +30,10 @@ Public Class EIQTests
             Assert.Equal({"50", "20", "15", "10", "5"}, {f.EIQ_A1ランクTb.Text, f.EIQ_A2ランクTb.Text, f.EIQ_BランクTb.Text, f.EIQ_CランクTb.Text, f.EIQ_DランクTb.Text})
             Assert.True(f.EIQ_バラ出荷行数Rb.Checked)
 
+            f.EIQ_A1ランクTb.Text = ""
+            押す(f.EIQ_計算開始Bt)
+            Assert.Contains("ランク設定確認修正ください", メッセージ)
+
             f.EIQ_A1ランクTb.Text = "45"
             f.EIQ_A2ランクTb.Text = "25"
             f.EIQ_ケース出荷PL数Rb.Checked = True

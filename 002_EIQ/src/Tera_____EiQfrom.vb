@@ -96,7 +96,12 @@ Partial Public Class Tera計算参考_EIQFrom
     Private Sub EIQ_計算開始Bt_Click(sender As Object, e As EventArgs) Handles EIQ_計算開始Bt.Click
 
         Dim ランク数 As Integer
-        ランク数 = Integer.Parse(EIQ_A1ランクTb.Text) + Integer.Parse(EIQ_A2ランクTb.Text) + Integer.Parse(EIQ_BランクTb.Text) + Integer.Parse(EIQ_CランクTb.Text) + Integer.Parse(EIQ_DランクTb.Text)
+        Dim A1値, A2値, B値, C値, D値 As Integer
+        If Not (Integer.TryParse(EIQ_A1ランクTb.Text, A1値) AndAlso Integer.TryParse(EIQ_A2ランクTb.Text, A2値) AndAlso Integer.TryParse(EIQ_BランクTb.Text, B値) AndAlso Integer.TryParse(EIQ_CランクTb.Text, C値) AndAlso Integer.TryParse(EIQ_DランクTb.Text, D値)) Then
+            MsgBox("ランク設定確認修正ください")
+            Exit Sub
+        End If
+        ランク数 = A1値 + A2値 + B値 + C値 + D値
         EIQ_ランクTb合計Tb.Text = CStr(ランク数)
         ' The five ranks are percentages and must add up to exactly 100; the defaults give
         ' 50+20+15+10+5 = 100.
