@@ -94,14 +94,11 @@ Partial Public Class Tera計算参考_EIQFrom
                         .Columns(ＩＴ).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
                         If wk < 0.001 Then
                             .Columns(ＩＴ).DefaultCellStyle.Format = "n4"
-                        End If
-                        If wk < 0.01 Then
+                        ElseIf wk < 0.01 Then
                             .Columns(ＩＴ).DefaultCellStyle.Format = "n3"
-                        End If
-                        If wk < 0.1 Then
+                        ElseIf wk < 0.1 Then
                             .Columns(ＩＴ).DefaultCellStyle.Format = "n2"
-                        End If
-                        If wk < 1 Then
+                        ElseIf wk < 1 Then
                             .Columns(ＩＴ).DefaultCellStyle.Format = "n1"
                         End If
                         If wk >= 1 Then
@@ -110,7 +107,8 @@ Partial Public Class Tera計算参考_EIQFrom
                     Else
                         .Columns(ＩＴ).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
                     End If
-5511:           Next
+5511:           On Error GoTo -1
+                Next
 
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
             End If

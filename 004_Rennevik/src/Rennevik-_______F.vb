@@ -291,15 +291,16 @@ Partial Public Class Rennevik_出荷データ加工F
 
                     If X > 0 Then
                         .Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
-                        If X < 0.001 Then .Columns(i).DefaultCellStyle.Format = "n4"
-                        If X < 0.01 Then .Columns(i).DefaultCellStyle.Format = "n3"
-                        If X < 0.1 Then .Columns(i).DefaultCellStyle.Format = "n2"
                         If X < 1 Then .Columns(i).DefaultCellStyle.Format = "n1"
+                        If X < 0.1 Then .Columns(i).DefaultCellStyle.Format = "n2"
+                        If X < 0.01 Then .Columns(i).DefaultCellStyle.Format = "n3"
+                        If X < 0.001 Then .Columns(i).DefaultCellStyle.Format = "n4"
                         If X >= 1 Then .Columns(i).DefaultCellStyle.Format = "n0"
                     Else
                         .Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
                     End If
 L0:
+                    On Error GoTo -1
                 Next
 
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells    '列幅は最長データに追従
