@@ -157,7 +157,9 @@ Partial Public Class Tera計算参考_EIQFrom
 
         ' Zoom keeps the aspect ratio when the box size differs from the bitmap.
         EIQ曲線Pb.SizeMode = PictureBoxSizeMode.Zoom
+        Dim oldImage As Image = EIQ曲線Pb.Image
         EIQ曲線Pb.Image = Picbitmap
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         GC.Collect() : GC.WaitForPendingFinalizers() '後処理
 
     End Sub

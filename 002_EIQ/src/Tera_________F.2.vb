@@ -242,7 +242,9 @@ Partial Public Class Tera計算参考_従来計算F
         g.Dispose()
 
         ABCパレートPb.SizeMode = PictureBoxSizeMode.Zoom
+        Dim oldImage As Image = ABCパレートPb.Image
         ABCパレートPb.Image = bmp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         '   'gc.Collect Releases managed resources and .NET objects
         '   'gc.WaitForPendingFinalizers Releases managed resources, .NET objects, and dropped references.

@@ -75,7 +75,9 @@ Partial Public Class バラ出荷コンテナ計算F
         End If
 
         出荷コンテナPb.SizeMode = PictureBoxSizeMode.StretchImage
+        Dim oldImage As Image = 出荷コンテナPb.Image
         出荷コンテナPb.Image = Image.FromFile(MyFile)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
     Private Sub 閉じるBt_Click(sender As Object, e As EventArgs) Handles 閉じるBt.Click
