@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# 起動スクリプト (Windows のドライブの代わり, shared/PLAN.md「The Windows drive」)
+# 起動スクリプト (Windows のドライブの代わり)
 #   ./start.sh            Renrano のメニューを起動
 #   ./start.sh part       001 配送センター規模計算 を単独で起動
 #   ./start.sh --new ...  実行フォルダーを作り直してから起動
