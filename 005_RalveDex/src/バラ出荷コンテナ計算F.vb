@@ -1,7 +1,7 @@
 Partial Public Class バラ出荷コンテナ計算F
     Inherits System.Windows.Forms.Form
 
-    Private Sub Tera計算参考_EIQFrom_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub バラ出荷コンテナ計算F_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         使用期限L.Text = "使用期限：" & 使用期限
         著作権L.Text = "著作権：" & 会社 + " " + 著作権
         ファイル確認()
