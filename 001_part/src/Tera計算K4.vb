@@ -492,7 +492,7 @@ Module Tera計算K4
         ' A "*" at position 2 or later cuts the name into a prefix. A leading "*" is kept and
         ' matched literally. Without "*", only the view with exactly that name matches.
         Dim 前方一致 As Boolean = InStr(Query名, "*") >= 2
-        If InStr(Query名, "*") >= 2 Then
+        If 前方一致 Then
             len = InStr(Query名, "*") - 1
             Query名 = Left(Query名, len)
         End If
@@ -544,7 +544,7 @@ Module Tera計算K4
         ' The prefix rules are the same as in DEL_Query. A name without "*" matches only the
         ' table with exactly that name.
         Dim 前方一致 As Boolean = InStr(Table名, "*") >= 2
-        If InStr(Table名, "*") >= 2 Then
+        If 前方一致 Then
             len = InStr(Table名, "*") - 1
             Table名 = Left(Table名, len)
         End If

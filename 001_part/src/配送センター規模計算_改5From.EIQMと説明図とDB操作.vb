@@ -411,7 +411,7 @@ Partial Public Class 配送センター規模計算_改5From
         ' matches by "T_A" and any text after "*" is ignored. A "*" in first position is kept
         ' literally.
         Dim 前方一致 As Boolean = InStr(Table名, "*") >= 2
-        If InStr(Table名, "*") >= 2 Then
+        If 前方一致 Then
             l = InStr(Table名, "*") - 1
             Table名 = Strings.Left(Table名, l)
         End If

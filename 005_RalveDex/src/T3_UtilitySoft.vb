@@ -1148,7 +1148,7 @@ NextCol:
         ' leading '*' is kept as a literal character, so it cannot select every view. Example:
         ' "Q1*" compares the first 2 characters of each view name with "Q1".
         Dim 前方一致 As Boolean = InStr(Query名, "*") >= 2
-        If InStr(Query名, "*") >= 2 Then         '最初の文字（１文字目）を指定サゲたものは削除対象としない
+        If 前方一致 Then         '最初の文字（１文字目）を指定サゲたものは削除対象としない
             DelLen = InStr(Query名, "*") - 1     '抹消対象テーブルを絞る
             Query名 = Left(Query名, DelLen)
         End If
@@ -1192,7 +1192,7 @@ NextCol:
         Dim cnt1 As Integer = 0   'abLE番号
         Dim DelLen As Integer = Table名.Length     '削除テーブル長さ
         Dim 前方一致 As Boolean = InStr(Table名, "*") >= 2
-        If InStr(Table名, "*") >= 2 Then         '最初の文字（１文字目）を指定サゲたものは削除対象としない
+        If 前方一致 Then         '最初の文字（１文字目）を指定サゲたものは削除対象としない
             DelLen = InStr(Table名, "*") - 1     '抹消対象テーブルを絞る
             Table名 = Left(Table名, DelLen)
         End If
