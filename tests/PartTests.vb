@@ -239,6 +239,9 @@ Public Class PartTests
             Assert.True(値(r, 23, 10) > 0)
             Assert.Equal(CStr(Int(値(r, 23, 10) + 0.99999)), f.出荷スペース面積Tb.Text)
             Assert.Equal(CStr(Int(値(r, 16, 10) + 0.99999)), f.出荷バース数Tb.Text)
+            ' 全データ平均の B容 は出荷日数 (見本は 5 日) で割る
+            Dim 平均 = 表("SELECT Sum(B容計) AS 計, Sum(B容の平均) AS 平均 FROM TB04_バラ出荷全データ平均容積")
+            Assert.Equal(CDbl(平均.Rows(0)("計")) / CDbl(f.全出荷日数Tb.Text), CDbl(平均.Rows(0)("平均")), 6)
             ' 出荷方法3 4Tアルミバン 直積み輸送: 仮置面積はそのトラックの行 (出荷コンテナ直積数 の 出荷仮置面積m2)
             Assert.Equal(13.27, 値(c, 6, 3), 9)
 
@@ -323,6 +326,7 @@ Public Class PartTests
             Assert.NotEqual(f.C中量棚_棚当り平面積Tb.Text, f.D中量棚_棚当り平面積Tb.Text)
             Assert.Equal(CDbl(f.D中量棚_棚当り平面積Tb.Text), 値(f.バラ棚集計1Dgv, 7, 16))
             Assert.Equal(CDbl(f.D中量棚_面積倍率Tb.Text), 値(f.バラ棚集計1Dgv, 7, 18))
+            Assert.Equal(900 * 600 / 1000 ^ 2, CDbl(f.D中量棚棚当りPic通路面積Tb.Text), 9)   ' Pic通路面積/棚 (m2)
             ' フロー棚 (C は中量棚のまま): 二度計算しても同じ、充填率 75 はそのまま
             f.Dフロー棚Rb.Checked = True
             押す(f.出荷作業スペース計算Tb)

@@ -53,9 +53,7 @@ Partial Public Class 配送センター規模計算_改5From
             Tera計算k1.棚計算結果_面積倍率 = A1中量棚_面積倍率Tb.Text
             バラ出荷中量棚仕様()
             A1中量棚棚当り面積Tb.Text = Tera計算k1.棚当り面積
-            ' Medium shelving shows a fixed picking aisle area instead of the value from the
-            ' calculation.
-            A1中量棚棚当りPic通路面積Tb.Text = 600
+            A1中量棚棚当りPic通路面積Tb.Text = Tera計算k1.棚当りPic通路面積
             ' Zeroed after the spec call and before the plane area is read. No replenishment aisle
             ' box is filled for medium shelving.
             Tera計算k1.棚当り補充通路面積 = 0
@@ -111,8 +109,7 @@ Partial Public Class 配送センター規模計算_改5From
             Tera計算k1.棚計算結果_面積倍率 = A2中量棚_面積倍率Tb.Text
             バラ出荷中量棚仕様()
             A2中量棚棚当り面積Tb.Text = Tera計算k1.棚当り面積
-            ' Fixed picking aisle area, as in zone A1.
-            A2中量棚棚当りPic通路面積Tb.Text = 600
+            A2中量棚棚当りPic通路面積Tb.Text = Tera計算k1.棚当りPic通路面積
             Tera計算k1.棚当り補充通路面積 = 0
             A2中量棚_棚当り平面積Tb.Text = Tera計算k1.棚当り計算平面積
             A2中量棚_間口有効幅Tb.Text = Tera計算k1.間口有効幅
@@ -165,8 +162,7 @@ Partial Public Class 配送センター規模計算_改5From
             Tera計算k1.棚計算結果_面積倍率 = B中量棚_面積倍率Tb.Text
             バラ出荷中量棚仕様()
             B中量棚棚当り面積Tb.Text = Tera計算k1.棚当り面積
-            ' Fixed picking aisle area, as in zone A1.
-            B中量棚棚当りPic通路面積Tb.Text = 600
+            B中量棚棚当りPic通路面積Tb.Text = Tera計算k1.棚当りPic通路面積
             Tera計算k1.棚当り補充通路面積 = 0
             B中量棚_棚当り平面積Tb.Text = Tera計算k1.棚当り計算平面積
             B中量棚_間口有効幅Tb.Text = Tera計算k1.間口有効幅
@@ -219,8 +215,7 @@ Partial Public Class 配送センター規模計算_改5From
             Tera計算k1.棚計算結果_面積倍率 = C中量棚_面積倍率Tb.Text
             バラ出荷中量棚仕様()
             C中量棚棚当り面積Tb.Text = Tera計算k1.棚当り面積
-            ' Fixed picking aisle area, as in zone A1.
-            C中量棚棚当りPic通路面積Tb.Text = 600
+            C中量棚棚当りPic通路面積Tb.Text = Tera計算k1.棚当りPic通路面積
             Tera計算k1.棚当り補充通路面積 = 0
             C中量棚_棚当り平面積Tb.Text = Tera計算k1.棚当り計算平面積
             C中量棚_間口有効幅Tb.Text = Tera計算k1.間口有効幅

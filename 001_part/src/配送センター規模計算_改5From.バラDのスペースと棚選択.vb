@@ -58,7 +58,7 @@ Partial Public Class 配送センター規模計算_改5From
             バラ出荷中量棚仕様()
 
             D中量棚棚当り面積Tb.Text = 棚当り面積
-            D中量棚棚当りPic通路面積Tb.Text = 600
+            D中量棚棚当りPic通路面積Tb.Text = 棚当りPic通路面積
             棚当り補充通路面積 = 0
             D中量棚_棚当り平面積Tb.Text = 棚当り計算平面積
             D中量棚_間口有効幅Tb.Text = 間口有効幅
