@@ -107,6 +107,14 @@ Public Class EIQTests
             Assert.Equal("2", f.EIQ表表示ページTb.Text)
             Assert.Equal(31, f.EIQ表1Dgv(1, 0).Value)
             EIQ表照合(f, 31)
+            ' 出荷先順位が決めた行数 (ケースは 438) より大きい日も、その順位まで行を作る
+            表読込("UPDATE T400_EIQ加工データ SET CケE順位 = 500 WHERE 出荷日 = '20240401' AND CケE順位 = 15")
+            押す(f.EIQ表戻るBt)
+            EIQ表照合(f, 1)
+            Assert.Equal(501, f.EIQ表1Dgv.RowCount)
+            ' 列番号の振り直しは見出し行を作り直して頁の先頭から番号を書く
+            f.列No書き換え()
+            Assert.Equal(" 1", f.EIQ表1Dgv(1, 0).Value)
 
             f.EIQTc.SelectedTab = f.Tera計算_EiQマトリクスTp
             押す(f.EIQマトリクス_開始Bt)
@@ -136,6 +144,15 @@ Public Class EIQTests
             Assert.Equal(表読込("SELECT * FROM T810_ケース条件抽出アイテム集計2").Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r(1))), CDbl(f.抽出I_計Tb.Text))
             Assert.Equal("N", 表読込("SELECT アイテム抽出 FROM T710_条件抽出アイテム区分マスター WHERE アイテム区分 = '日用品'").Rows(0)(0))
             Assert.Equal("40", 表読込("SELECT Iエンド FROM T710_条件抽出EI順位マスター").Rows(0)(0))
+            ' 作業Dgv の行が列より多くても、見出し行と各行と縦計の行 (作業Dgv の新しい行の位置) を写す
+            f.作業Dgv.DataSource = Nothing
+            f.作業Dgv.Columns.Clear()
+            f.作業Dgv.Columns.Add("順位", "順位")
+            f.作業Dgv.Columns.Add("数", "数")
+            For k = 1 To 4 : f.作業Dgv.Rows.Add(k, k * 10) : Next
+            f.作業Dgvから画面Dgv表示(f.抽出_従来計算アイテムDgv, 1)
+            Assert.Equal("縦計", f.抽出_従来計算アイテムDgv.Item(0, 5).Value)
+            Assert.Equal(100.0, CDbl(f.抽出_従来計算アイテムDgv.Item(1, 5).Value))
             Assert.Equal("ケース出荷のバラ換算", f.抽出EIQマトリクス表_出荷区分Tb.Text)
             Assert.Equal(6, f.抽出EIQマトリクス表Dgv.RowCount)
             Assert.Equal("バラ換算", f.Frケース出荷表示単位Tb.Text)

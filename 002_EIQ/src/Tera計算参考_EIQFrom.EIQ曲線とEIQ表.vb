@@ -276,6 +276,10 @@ Partial Public Class Tera計算参考_EIQFrom
             Else
                 Max行 = 495
             End If
+            ' 分析日の出荷先順位がこれより大きいときは、その順位まで行を作る
+            For kk As Integer = 0 To 作業Dgv.RowCount - 1
+                If 作業Dgv.Item(0, kk).Value > Max行 Then Max行 = 作業Dgv.Item(0, kk).Value
+            Next
 
             Dim f1 As Integer
             Dim g1 As Integer
@@ -288,8 +292,7 @@ Partial Public Class Tera計算参考_EIQFrom
                 .Columns.Item(I1).HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
             Next
 
-            ' Row index equals destination rank, so every destination rank in 作業Dgv must be at
-            ' most Max行 or the cell write below fails.
+            ' Row index equals destination rank, so rows go up to the largest rank in 作業Dgv.
             For J1 As Integer = 0 To Max行
                 .Rows.Add()
                 .Item(0, J1).Value = J1
@@ -444,6 +447,7 @@ Partial Public Class Tera計算参考_EIQFrom
 
     Public Sub 列No書き換え()
         EIQ表1Dgv.Rows.Clear()
+        EIQ表1Dgv.Rows.Add()   '行の追加は止めてあるので、番号を書く見出し行を作り直す
 
         Dim i1 As Integer
         Dim J As Integer

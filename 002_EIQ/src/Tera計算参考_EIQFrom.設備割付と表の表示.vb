@@ -28,7 +28,7 @@ Partial Public Class Tera計算参考_EIQFrom
             列数 = 作業Dgv.Columns.Count
             .ColumnCount = 列数
             行数 = 作業Dgv.Rows.Count
-            .RowCount = 列数 - 1
+            .RowCount = 行数 + 1
             For COL = 0 To 列数 - 1
                 .Item(COL, 0).Value = 作業Dgv.Columns(COL).HeaderText
                 .Columns(COL).DefaultCellStyle.Format = "#,0"
