@@ -66,6 +66,14 @@ Public Class EIQ従来計算Tests
                 ' 40 番目のアイテムの行数を 300 にして描き直すと、原点から 40 画素目にその棒が立つ
                 .Item(1, 39).Value = 300
             End With
+            ' テーブル一覧削除 は名前が型に合う表を消す
+            f.テーブル一覧削除("TABC0*")
+            Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "C:\Tera計算Data\Tera計算.accdb"))
+                cn.Open()
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand("SELECT Count(*) FROM sqlite_master WHERE name LIKE 'TABC0%'", cn)
+                    Assert.Equal(0L, cmd.ExecuteScalar())
+                End Using
+            End Using
             f.ABCパレート図作成()
             Dim 図 As Bitmap = f.ABCパレートPb.Image
             Dim x = CInt(Int(図.Width * 0.1)) + 40, y0 = CInt(Int(図.Height * 0.9))
@@ -85,6 +93,10 @@ Public Class EIQ従来計算Tests
             押す(f.出荷単位別集計_表示開始Bt)
             f.出荷単位別集計2_比率Rb.Checked = True
             Assert.Equal(100.0, CDbl(f.出荷単位別集計2Dgv.Item(3, 4).Value), 6)
+            ' 出荷単位別の合計 (出荷先は単位ごとに数える) を出した後も、全データの比率は全体の合計で割る
+            f.全データ集計_実数Rb.Checked = True
+            f.全データ集計_物量比Rb.Checked = True
+            Assert.Equal(100.0, CDbl(f.T230_日別集計Dgv.Item(1, f.T230_日別集計Dgv.RowCount - 1).Value), 6)
 
             f.出荷単位別集計_ケース単位出荷Rb.Checked = True
             Dim 行数 = f.出荷単位別集計Chart.Series("行数").Points.Select(Function(p) p.YValue).ToArray()

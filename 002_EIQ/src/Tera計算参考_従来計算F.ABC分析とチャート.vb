@@ -412,16 +412,20 @@ Partial Public Class Tera計算参考_従来計算F
         dt.Dispose()
     End Sub
     Public Sub テーブル一覧削除(テーブル名 As String)
-        Dim tbl As Object = Tera計算参考K1.MyDB
+        Dim cat As New ADOX.Catalog
+        cat.let_ActiveConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Tera計算参考K1.MyDB & ";")
+        Dim tbl As Object = cat.Tables
         Dim i As Object
         Dim Del_Tbl As New Collection
         For Each i In tbl
             If i.Name Like テーブル名 Then
+                Del_Tbl.Add(i.Name)
             End If
         Next
         For J As Integer = 1 To Del_Tbl.Count
             tbl.Delete(Del_Tbl.Item(J))
         Next
+        cat.ActiveConnection.Close()
     End Sub
     Public Sub テーブル一覧削除1(テーブル名 As String)
         ' This process using 'DoCmd, is done in the macro.

@@ -414,11 +414,12 @@ Partial Public Class Tera計算参考_従来計算F
 
             Dim SUM As Double
             Dim 全データ As Double
+            '出荷単位別の合計 (出荷先・アイテムは単位ごとに数えるので重なる) は同じ名前の Static に持ち、全データ集計の比率表示が割る全体の合計は上書きしない
+            Static 全データ延べ発送先数, 全データ延べアイテム数, 全データ行数, 全データバラ数, 全データケース換算, 全データPL換算, 全データ容積換算, 全データ重量換算 As Double
             For MyCol = 0 To MyColNo - 1
                 .Item(MyCol, 0).Value = 作業Dgv.Columns(MyCol).HeaderCell.Value : Next
 
-            ' The 実数 branch overwrites the shared 全データ totals with the per-unit sums. The 比率 views
-            ' here and in 全データ集計 divide by whatever was stored last.
+            ' The 実数 branch keeps the per-unit sums for the 比率 view of this table only.
             If 出荷単位別集計2_実数Rb.Checked Then
                 For MyCol = 0 To MyColNo - 1
                     SUM = 0
