@@ -863,26 +863,34 @@ Namespace Stubs
         End Function
 
         ''' <summary>
-        ''' TRANSFORM 集計 SELECT … GROUP BY … PIVOT 列: ピボットの値ごとに一列 (値の昇順)
+        ''' TRANSFORM 集計 SELECT … GROUP BY … PIVOT 列: ピボットの値ごとに一列 (値の昇順)。
+        ''' PIVOT 列 IN (値, …) なら挙げた値を挙げた順に列にする (データに無い値も空の列になる)
         ''' </summary>
         Private Shared Function クロス集計(ByVal conn As SqliteConnection, ByVal l As List(Of 字句), ByVal 引数名 As List(Of String), ByVal 引数 As IList(Of Object), ByVal tx As SqliteTransaction) As String
             Dim 選択 = 語の位置(l, "SELECT")
             Dim 軸 = 語の位置(l, "PIVOT")
             Dim 集計 = 詰める(部分(l, 1, 選択))
-            Dim 軸式 = 詰める(部分(l, 軸 + 1))
+            Dim 列挙 = 語の位置(l, "IN", 軸)
+            Dim 軸式 = 詰める(部分(l, 軸 + 1, 列挙))
             Dim 取得 = 語の位置(l, "FROM", 選択)
             Dim 群 = 語の位置(l, "GROUP", 取得)
             Dim 番号 As Integer = 0
             ' ピボットの値
             Dim 値 As New List(Of Object)
-            Dim 値SQL = "SELECT DISTINCT " & 書出し(軸式, 引数名, 番号) & " " & 書出し(部分(l, 取得, If(群 < 0, 軸, 群)), 引数名, 番号) & " ORDER BY 1"
-            Using cmd = 命令(conn, 値SQL, 引数, tx)
-                Using r = cmd.ExecuteReader()
-                    While r.Read()
-                        値.Add(r.GetValue(0))
-                    End While
+            If 列挙 >= 0 Then
+                For Each t In 部分(l, 列挙 + 1).Where(Function(x) x.種類 = "dq" OrElse x.種類 = "sq" OrElse x.種類 = "num")
+                    値.Add(If(t.種類 = "num", CObj(Double.Parse(t.文字, Globalization.CultureInfo.InvariantCulture)), t.文字))
+                Next
+            Else
+                Dim 値SQL = "SELECT DISTINCT " & 書出し(軸式, 引数名, 番号) & " " & 書出し(部分(l, 取得, If(群 < 0, 軸, 群)), 引数名, 番号) & " ORDER BY 1"
+                Using cmd = 命令(conn, 値SQL, 引数, tx)
+                    Using r = cmd.ExecuteReader()
+                        While r.Read()
+                            値.Add(r.GetValue(0))
+                        End While
+                    End Using
                 End Using
-            End Using
+            End If
             番号 = 0
             Dim 行見出し = 書出し(部分(l, 選択 + 1, 取得), 引数名, 番号)
             Dim 括弧 = 集計.FindIndex(Function(t) t.Is記号("("))

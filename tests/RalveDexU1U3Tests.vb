@@ -102,6 +102,11 @@ Public Class RalveDexU1U3Tests
             Assert.Equal(27.231, CDbl(g.Item(23, 10).Value), 2)
             Assert.Equal("1", f.出荷バース数Tb.Text)
             Assert.Equal("28", f.出荷スペース面積Tb.Text)      ' 27.23 m2 を切上げ
+            ' 積載率が空なら計算せずに知らせ、前の結果を残す
+            f.出荷方法2輸送機器積載率Tb.Text = ""
+            押す(f.出荷スペース計算開始Btn)
+            Assert.Equal({"積載率には数値を入れてください"}, メッセージ)
+            Assert.Equal("28", f.出荷スペース面積Tb.Text)
         End Using
     End Sub
 

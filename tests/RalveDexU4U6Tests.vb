@@ -110,6 +110,20 @@ Public Class RalveDexU4U6Tests
             Assert.Equal("0.1", f.空コンテナPL換算L.Text)
             f.バラ出荷容器_四捨五入Rb.Checked = True
             Assert.Equal("18", f.実コンテナ数L.Text)
+            ' 充填率を打つ途中の数値でない文字は計算容積を変えない
+            Dim 容積 = f.出荷コンテナ計算容積Tb.Text
+            f.出荷コンテナ充填率Tb.Text = "8a"
+            Assert.Equal(容積, f.出荷コンテナ計算容積Tb.Text)
+            ' その日に I ランク B のアイテムが無くても、他のランクは自分の欄に入り B は 0
+            Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, T3_UtilitySoft.MyDB))
+                cn.Open()
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand("DELETE FROM T400_EIQ加工データ WHERE 出荷日 = '2023/04/03' AND B行Iランク = 'B'", cn)
+                    cmd.ExecuteNonQuery()
+                End Using
+                Dim D = f.K1_I_DTb.Text
+                押す(f.コンテナ容積計算_開始)
+                Assert.Equal({"0", D}, {f.K1_I_BTb.Text, f.K1_I_DTb.Text})
+            End Using
         End Using
     End Sub
 

@@ -34,6 +34,13 @@ Partial Public Class T3_4出荷スペースFrom
         Me.Close()
     End Sub
     Private Sub 出荷スペースとバース数計算()
+        ' 積載率が空か数値でないと段ボール・コンテナの計算が途中で止まるので、計算せずに知らせる
+        For Each 積載率Tb In {出荷方法1トラック積載率Tb, 出荷方法1輸送機器積載率Tb, 出荷方法2トラック積載率Tb, 出荷方法2輸送機器積載率Tb, 出荷方法3トラック積載率Tb, 出荷方法3輸送機器積載率Tb}
+            If Not IsNumeric(積載率Tb.Text) Then
+                MsgBox("積載率には数値を入れてください")
+                Exit Sub
+            End If
+        Next
         Call 出荷段ボール計算()              '段ボールの計算
         Call 出荷コンテナ計算()               '出荷スペースの計算
         Call 出荷スペースとバース数集計()   '出荷スペースの集計及びコンテナPL化後の積載数表示

@@ -279,7 +279,7 @@ Partial Public Class T3_4出荷スペースFrom
         End With
         Return 結果
     End Function
-    Private Function 空輸送機面積(ByVal 機器名 As String) As Integer
+    Private Function 空輸送機面積(ByVal 機器名 As String) As Double
         Dim i As Integer
         Dim 結果 As Double
         With 輸送機器仕様Dgv
@@ -290,8 +290,8 @@ Partial Public Class T3_4出荷スペースFrom
                 End If
             Next
         End With
-        ' Same CInt rounding as above, and column 10 is the "折りたたみm2" column.
-        Return CInt(結果)
+        ' Column 10 is the "折りたたみm2" column, kept with its fraction.
+        Return 結果
     End Function
     Private Function トラック別搬送機器積載時間(ByVal 車種名 As String, ByVal 機器名 As String) As Double
         Dim i As Integer

@@ -129,11 +129,11 @@ Partial Public Class バラ出荷コンテナ計算F
 
     Private Sub 出荷コンテナ計算容積()
 
-        If 出荷コンテナ充填率Tb.Text = "" Then Exit Sub
+        If Not IsNumeric(出荷コンテナ充填率Tb.Text) Then Exit Sub
 
         Dim Text1 = バラ出荷_コンテナ選択Cb.Text
         Dim A容積 As Double
-        ' Non-numeric text raises a conversion error here; only the empty case is caught above.
+        ' Empty or non-numeric text, such as a half-typed rate, leaves both boxes as they are.
         Dim B充填率 As Double = 出荷コンテナ充填率Tb.Text / 100
 
         ' Any other container text leaves A容積 at 0, so both boxes then show 0.

@@ -68,16 +68,21 @@ Partial Public Class バラ出荷コンテナ計算F
 
         Dim 計 As Double = 0
 
-        ' Rows 0 to 4 are taken as ranks A1, A2, B, C and D in that order, so at least five rows
-        ' are needed. A null row leaves its text box unchanged.
-        For i = 0 To 4
+        ' Column 1 holds the rank, so each count goes to the box of its own rank. A rank with no
+        ' items on the day has no row and shows 0.
+        K1_I_A1Tb.Text = "0"
+        K1_I_A2Tb.Text = "0"
+        K1_I_BTb.Text = "0"
+        K1_I_CTb.Text = "0"
+        K1_I_DTb.Text = "0"
+        For i = 0 To 作業Dgv.RowCount - 1
             If Not 作業Dgv(2, i).Value Is System.DBNull.Value Then
                 計 += 作業Dgv(2, i).Value
-                If i = 0 Then K1_I_A1Tb.Text = 作業Dgv(2, 0).Value
-                If i = 1 Then K1_I_A2Tb.Text = 作業Dgv(2, 1).Value
-                If i = 2 Then K1_I_BTb.Text = 作業Dgv(2, 2).Value
-                If i = 3 Then K1_I_CTb.Text = 作業Dgv(2, 3).Value
-                If i = 4 Then K1_I_DTb.Text = 作業Dgv(2, 4).Value
+                If 作業Dgv(1, i).Value = "A1" Then K1_I_A1Tb.Text = 作業Dgv(2, i).Value
+                If 作業Dgv(1, i).Value = "A2" Then K1_I_A2Tb.Text = 作業Dgv(2, i).Value
+                If 作業Dgv(1, i).Value = "B" Then K1_I_BTb.Text = 作業Dgv(2, i).Value
+                If 作業Dgv(1, i).Value = "C" Then K1_I_CTb.Text = 作業Dgv(2, i).Value
+                If 作業Dgv(1, i).Value = "D" Then K1_I_DTb.Text = 作業Dgv(2, i).Value
             End If
         Next
         Me.K1_I_計Tb.Text = 計
@@ -127,9 +132,10 @@ Partial Public Class バラ出荷コンテナ計算F
 
         MyTable = ""
         MyDgv = コンテナ容積計算EIQDgv
-        ' The crosstab makes one column per I-rank value. The copy below expects date, E rank and
-        ' exactly five of those columns.
-        MySQL = "TRANSFORM Sum(QF20_IEランク出荷先別容積集計.容積換算) AS 容積換算 SELECT QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク FROM QF20_IEランク出荷先別容積集計 GROUP BY QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク PIVOT QF20_IEランク出荷先別容積集計.B行Iランク;"
+        ' The crosstab makes one column for each of the five I ranks, listed in the PIVOT, so a rank
+        ' with no volume on the day still has its (empty) column. The copy below expects date, E
+        ' rank and those five columns.
+        MySQL = "TRANSFORM Sum(QF20_IEランク出荷先別容積集計.容積換算) AS 容積換算 SELECT QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク FROM QF20_IEランク出荷先別容積集計 GROUP BY QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク PIVOT QF20_IEランク出荷先別容積集計.B行Iランク IN (""A1"",""A2"",""B"",""C"",""D"");"
         TextBox1.Text = MySQL
         作業Dgv読込(MyTable, MySQL)
 
@@ -211,7 +217,7 @@ Partial Public Class バラ出荷コンテナ計算F
 
         MyTable = ""
         MyDgv = コンテナ容積計算EIQDgv
-        MySQL = "TRANSFORM Sum(QF20_IEランク出荷先別容積集計.容積換算) AS 容積換算 SELECT QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク FROM QF20_IEランク出荷先別容積集計 GROUP BY QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク PIVOT QF20_IEランク出荷先別容積集計.B行Iランク;"
+        MySQL = "TRANSFORM Sum(QF20_IEランク出荷先別容積集計.容積換算) AS 容積換算 SELECT QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク FROM QF20_IEランク出荷先別容積集計 GROUP BY QF20_IEランク出荷先別容積集計.出荷日, QF20_IEランク出荷先別容積集計.B行Eランク PIVOT QF20_IEランク出荷先別容積集計.B行Iランク IN (""A1"",""A2"",""B"",""C"",""D"");"
         TextBox1.Text = MySQL
         作業Dgv読込(MyTable, MySQL)
 
