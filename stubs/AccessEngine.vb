@@ -878,8 +878,9 @@ Namespace Stubs
             ' ピボットの値
             Dim 値 As New List(Of Object)
             If 列挙 >= 0 Then
-                For Each t In 部分(l, 列挙 + 1).Where(Function(x) x.種類 = "dq" OrElse x.種類 = "sq" OrElse x.種類 = "num")
-                    値.Add(If(t.種類 = "num", CObj(Double.Parse(t.文字, Globalization.CultureInfo.InvariantCulture)), t.文字))
+                ' コードが挙げるのは文字列の値だけ
+                For Each t In 部分(l, 列挙 + 1).Where(Function(x) x.種類 = "dq" OrElse x.種類 = "sq")
+                    値.Add(t.文字)
                 Next
             Else
                 Dim 値SQL = "SELECT DISTINCT " & 書出し(軸式, 引数名, 番号) & " " & 書出し(部分(l, 取得, If(群 < 0, 軸, 群)), 引数名, 番号) & " ORDER BY 1"

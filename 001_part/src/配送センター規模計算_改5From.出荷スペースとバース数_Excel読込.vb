@@ -321,8 +321,8 @@ Partial Public Class 配送センター規模計算_改5From
         'バラ出荷平均容積
         Dim 出荷日数 As String = 全出荷日数Tb.Text
         ' B容の平均 is each group's total bara volume divided by the day count read above. For
-        ' example, 30 m3 over 6 days gives 5 m3. The 0 columns are placeholders that later code fills by container type and
-        ' carton size name.
+        ' example, 30 m3 over 6 days gives 5 m3. The 0 columns are placeholders that later code
+        ' fills by container type and carton size name.
         SQL_List.Add("SELECT ""全データ平均"" AS 出荷日, TB00_バラ出荷容積集計.GPLEランク, TB00_バラ出荷容積集計.出荷先, TB00_バラ出荷容積集計.出荷区分, Sum(TB00_バラ出荷容積集計.B容の合計) AS B容計, Sum([TB00_バラ出荷容積集計]![B容の合計]/" & CInt(出荷日数) & ") AS B容の平均, 0 AS 31型, 0 AS 40型, 0 AS 51型, 0 AS 60型, 0 AS ゆうパケット, 0 AS 60サイズ, 0 AS 80サイズ, 0 AS 100サイズ, 0 AS 120サイズ, 0 AS 140サイズ, 0 AS 160サイズ, 0 AS 180サイズ, 0 AS 200サイズ INTO TB04_バラ出荷全データ平均容積 FROM TB00_バラ出荷容積集計 GROUP BY ""全データ平均"", TB00_バラ出荷容積集計.GPLEランク, TB00_バラ出荷容積集計.出荷先, TB00_バラ出荷容積集計.出荷区分;")
 
         Sqlcommands_Add(SQL_List)
