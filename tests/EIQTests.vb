@@ -69,6 +69,14 @@ Public Class EIQTests
             Assert.Equal("", f.進行状況Tb.Text)
         End Using
         Assert.Equal("50", 表読込("SELECT ランクA1 FROM My_DATA1").Rows(0)(0))
+        ' 日別集計・曲線の表が空 (計算の前) でも開き、曲線は作図せずに知らせる
+        表読込("DELETE FROM T230_日別集計")
+        表読込("DELETE FROM TEIQ曲線_アイテム")
+        Using f As New EIQ参考.Tera計算参考_EIQFrom()
+            Assert.Null(処理中の例外(Sub() 表示(f)))
+            押す(f.EIQ曲線_作図開始Tb)
+            Assert.Contains("EIQ曲線データなし、EIQ分析計算から処理してください", メッセージ)
+        End Using
     End Sub
 
     ''' <summary>EIQ表の各セルが T400 のその出荷先順位・アイテム順位のケース数の合計と一致するか</summary>

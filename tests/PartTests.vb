@@ -256,6 +256,14 @@ Public Class PartTests
             Assert.Equal(CStr(Int(値(r, 23, 10) + 0.99999)), f.出荷スペース面積Tb.Text)
             Assert.True(値(f.スペース面積集計Dgv, 1, 15) > 一度目の集計)
             Assert.True(CDbl(f.敷地面積Tb.Text) > 一度目の敷地)
+
+            ' 大きい箱に入りきらない残りは、その容積が入る一番小さい箱に入れる
+            ' (充填率 50%: 0.16585 m3 = 200サイズ 0.144 × 1 + 残り 0.02185 → 120サイズ 0.0315)
+            f.脱ボール充填率Tb.Text = "50"
+            押す(f.出荷スペース計算開始Btn)
+            Dim p = f.出荷梱包計算データDgv
+            Assert.Equal(0.16585, CDbl(p.Item("B容計", 0).Value), 9)
+            Assert.Equal({1.0, 1.0}, {CDbl(p.Item("200サイズ", 0).Value), CDbl(p.Item("120サイズ", 0).Value)})
         End Using
         Assert.Empty(メッセージ)
     End Sub

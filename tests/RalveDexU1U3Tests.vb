@@ -23,6 +23,11 @@ Public Class RalveDexU1U3Tests
                 Assert.Equal(b.Item2, 開いた画面.Last())
             Next
             Assert.Equal(5, 開いた画面.Count)
+            ' 出荷梱包物量のファイルが無ければ知らせて閉じ、仕様の読込と計算には進まない
+            IO.File.Delete(RalveDex.T3_UtilitySoft.Dat保存Path & "\SoftData\スペース計算.xlsx")
+            モーダル画面を閉じる = False
+            Assert.Null(処理中の例外(Sub() 押す(f.出荷スペースBt)))
+            Assert.Equal({"ファイルなし スペース計算2A出荷梱包物量から処理、終了します"}, メッセージ)
         End Using
     End Sub
 

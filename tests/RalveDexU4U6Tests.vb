@@ -71,7 +71,9 @@ Public Class RalveDexU4U6Tests
             押す(f.Text再計算Tb)
             f.CTb.Text = ""
             押す(f.Text再計算Tb)
-            Assert.Equal({"クリアランス誤記入？", "クリアランス未記入"}, メッセージ)
+            f.CTb.Text = "2O0"
+            押す(f.Text再計算Tb)
+            Assert.Equal({"クリアランス誤記入？", "クリアランス未記入", "クリアランス誤記入？"}, メッセージ)
             Assert.Equal("2939", f.RTb.Text)
             押す(f.リーチ閉じるBt)
         End Using
@@ -130,6 +132,11 @@ Public Class RalveDexU4U6Tests
     <Fact>
     Public Sub U5_カウンター型も選んだ型式でRを求め再計算と一致しリーチ型は自力入力で再計算できる()
         実行フォルダー準備()
+        ' カウンター型の行はリーチ量の欄が空でもよい
+        Using p As New OfficeOpenXml.ExcelPackage(New IO.FileInfo("C:\Tera計算Data\フォーク積付通路計算\フォークリフト車種.xlsx"))
+            p.Workbook.Worksheets("カタログDat").Cells("K5").Value = Nothing
+            p.Save()
+        End Using
         Using f As New 積付通路幅計算From()
             表示(f)
             f.カウンター3輪型Rb.Checked = True

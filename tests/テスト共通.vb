@@ -76,6 +76,16 @@ Public Module テスト共通
         Application.DoEvents()
     End Sub
 
+    ''' <summary>処理の間に画面が Application.ThreadException に渡した例外 (Load の中の例外はそこへ行く)</summary>
+    Public Function 処理中の例外(ByVal 処理 As Action) As Exception
+        Dim 例外 As Exception = Nothing
+        Dim 受ける As Threading.ThreadExceptionEventHandler = Sub(s, e) 例外 = e.Exception
+        AddHandler Application.ThreadException, 受ける
+        処理()
+        RemoveHandler Application.ThreadException, 受ける
+        Return 例外
+    End Function
+
     ''' <summary>画面を表示して Load を走らせる</summary>
     Public Sub 表示(ByVal f As Form)
         f.Show()

@@ -424,11 +424,11 @@ Partial Public Class 配送センター規模計算_改5From
                     ダンボールサイズ = 段ボールサイズ表Dgv.Item(8, i).Value * 充填率
                     MySize = 段ボールサイズ表Dgv.Item(1, i).Value
                     ' With 0.25 m3 and an effective box of 0.1 m3, 2 boxes are written and the
-                    ' leftover 0.5 is passed as a fraction of a box. When the volume is below the
-                    ' box size, the whole volume is passed instead.
+                    ' leftover 0.05 m3 is passed as a volume. When the volume is below the box
+                    ' size, the whole volume is passed instead.
                     If B容量 >= ダンボールサイズ Then
                         出荷梱包計算データDgv.Item(MySize, j).Value = Int(B容量 / ダンボールサイズ)
-                        余り容量 = (B容量 / ダンボールサイズ) - Int(B容量 / ダンボールサイズ)
+                        余り容量 = B容量 - Int(B容量 / ダンボールサイズ) * ダンボールサイズ
                         If 余り容量 > 0 Then
                             余りB容計の計算(j, 余り容量)
                         End If

@@ -148,9 +148,8 @@ Partial Public Class Tera計算参考_EIQFrom
 
                 End If
             Next
-            ' The grid must hold at least one row, or Item(0, 0) throws; an empty grid leaves row
-            ' index 0.
-            EIQ分析日Cb.Text = .Item(0, EIQ最大日付行).Value
+            ' 日別集計が空 (計算の前) なら分析日は選ばない
+            If .RowCount > 0 Then EIQ分析日Cb.Text = .Item(0, EIQ最大日付行).Value
         End With
     End Sub
 
@@ -263,6 +262,7 @@ Partial Public Class Tera計算参考_EIQFrom
     Private Sub EIQ曲線_作図開始Tb_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EIQ曲線_作図開始Tb.Click
         '   データ読み込み
         Call Tera計算_EIQ曲線データ読込()
+        If TEIQ曲線_アイテムDgv.RowCount = 0 Then Exit Sub  'データなし (読込で知らせた)
         Call EIQ曲線_作図開始()
     End Sub
     Sub Tera計算_EIQ曲線データ読込()
@@ -279,6 +279,11 @@ Partial Public Class Tera計算参考_EIQFrom
         MyDgv = TEIQ曲線_アイテムDgv
         Call EIQデータDgv表示(MyTable, MySQL, MyDgv)
         TEIQ曲線_アイテムTb.Text = "TEIQ曲線_アイテム"
+        ' 曲線の表が空 (EIQ分析計算の前) なら読む行も描く点も無いので、知らせて止める
+        If TEIQ曲線_アイテムDgv.RowCount = 0 Then
+            MsgBox("EIQ曲線データなし、EIQ分析計算から処理してください")
+            Exit Sub
+        End If
         '   Q E IK GIKの値を読み込み　テキストボックスに入れる。
 
         MySQL = "SELECT TEIQ曲線_アイテム.出荷日, Count(TEIQ曲線_アイテム.[アイテム]) AS アイテム数, Sum(TEIQ曲線_アイテム.行数) AS 行数計, Sum(TEIQ曲線_アイテム.[バラ数]) AS バラ数計 From TEIQ曲線_アイテム GROUP BY TEIQ曲線_アイテム.出荷日;"
@@ -289,7 +294,7 @@ Partial Public Class Tera計算参考_EIQFrom
         Call DGV高速表示(MyDgv, MySQL, MyTable)
 
         ' Only the first grouped row is read, so with several 出荷日 values just one date fills the
-        ' boxes. An empty result makes Item(0, 0) throw.
+        ' boxes.
         EIQ曲線_分析日Tb.Text = 作業Dgv.Item(0, 0).Value
         EIQ曲線_ITb.Text = 作業Dgv.Item(1, 0).Value
         EIQ曲線_IKTb.Text = 作業Dgv.Item(2, 0).Value

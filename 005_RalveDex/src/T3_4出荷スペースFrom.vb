@@ -9,6 +9,8 @@ Partial Public Class T3_4出荷スペースFrom
         有効期間L.Text = "有効期間 " & 試用版有効期限
 
         スペース計算2A計算結果_Excel読込()
+        ' ファイルなしで閉じたとき (梱包物量の表が作られていない) は、仕様の読込と計算をしない
+        If 出荷梱包計後の容積Dgv.ColumnCount = 0 Then Exit Sub
 
         トラック及び輸送機器仕様_Excel読込()
 

@@ -204,8 +204,9 @@ Public Class 積付通路幅計算From
                     Dim PW As Double = PWTb.Text
                     PDTb.Text = .Item("パレット奥行", i).Value
                     Dim PD As Double = PDTb.Text
-                    RSTb.Text = .Item("リーチ量", i).Value
-                    Dim RS As Double = RSTb.Text
+                    ' カウンター型はリーチ量を使わないので、その欄は空 (DBNull) でもよい (RS は 0)
+                    RSTb.Text = .Item("リーチ量", i).Value.ToString
+                    Dim RS As Double = Val(RSTb.Text)
                     FOTb.Text = .Item("フロントオーバーハング", i).Value
                     Dim FO As Double = FOTb.Text
                     CTb.Text = .Item("クリアランス", i).Value
@@ -339,8 +340,7 @@ Public Class 積付通路幅計算From
         Dim C As Double
         Dim BO As Double
 
-        ' Empty checks must come before the range checks. Comparing "" with a number converts the
-        ' text to Double and throws.
+        ' 空の欄は先に未記入と知らせる。数値でない欄は範囲の検査で誤記入と知らせる (数と比べると例外になる)
         If 車体全幅Tb.Text = "" Then
             MsgBox("車体全幅未記入")
             Exit Sub
@@ -363,25 +363,25 @@ Public Class 積付通路幅計算From
             MsgBox("クリアランス未記入")
             Exit Sub
 
-        ElseIf 車体全幅Tb.Text < 800 Or 車体全幅Tb.Text > 2000 Then
+        ElseIf Not IsNumeric(車体全幅Tb.Text) OrElse (車体全幅Tb.Text < 800 Or 車体全幅Tb.Text > 2000) Then
             MsgBox("車体全幅誤記入？")
             Exit Sub
-        ElseIf R1Tb.Text < 1000 Or R1Tb.Text > 3000 Then
+        ElseIf Not IsNumeric(R1Tb.Text) OrElse (R1Tb.Text < 1000 Or R1Tb.Text > 3000) Then
             MsgBox("車体旋回半径誤記入？")
             Exit Sub
-        ElseIf PWTb.Text < 700 Or PWTb.Text > 2000 Then
+        ElseIf Not IsNumeric(PWTb.Text) OrElse (PWTb.Text < 700 Or PWTb.Text > 2000) Then
             MsgBox("パレット幅誤記入？")
             Exit Sub
-        ElseIf PDTb.Text < 900 Or PDTb.Text > 2000 Then
+        ElseIf Not IsNumeric(PDTb.Text) OrElse (PDTb.Text < 900 Or PDTb.Text > 2000) Then
             MsgBox("パレット奥行誤記入？")
             Exit Sub
-        ElseIf リーチ型Rb.Checked = True AndAlso (RSTb.Text < 300 Or RSTb.Text > 1000) Then
+        ElseIf リーチ型Rb.Checked = True AndAlso (Not IsNumeric(RSTb.Text) OrElse (RSTb.Text < 300 Or RSTb.Text > 1000)) Then
             MsgBox("リーチストローク誤記入？")
             Exit Sub
-        ElseIf FOTb.Text < 100 Or FOTb.Text > 800 Then
+        ElseIf Not IsNumeric(FOTb.Text) OrElse (FOTb.Text < 100 Or FOTb.Text > 800) Then
             MsgBox("フロントオーバーハング誤記入？")
             Exit Sub
-        ElseIf CTb.Text < 80 Or CTb.Text > 500 Then
+        ElseIf Not IsNumeric(CTb.Text) OrElse (CTb.Text < 80 Or CTb.Text > 500) Then
             MsgBox("クリアランス誤記入？")
             Exit Sub
         End If
